@@ -1,0 +1,5 @@
+Partial Public Class dsLoadA
+    Partial Class TextyDataTable
+
+    End Class
+End Class

@@ -1,0 +1,11 @@
+Imports System.Data.OleDb
+Imports System.Security.Permissions
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class
