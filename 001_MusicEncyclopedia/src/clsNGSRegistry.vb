@@ -1,6 +1,8 @@
 Imports Microsoft.Win32
 Module clsNGSRegistry
 
+    Public Const HKEY_CLASSES_ROOT As Integer = 0
+
     ''' <summary>
     ''' Maps 0 ClassesRoot, 1 CurrentConfig, 2 CurrentUser, 3 DynData, 4 LocalMachine, 5
     ''' PerformanceData and 6 Users; any other number falls back to LocalMachine.

@@ -234,6 +234,7 @@ Partial Public Class frmMain
             ' replaced.
             If OD.State = "open" Then                                                                       'if you try open another without closing old
                 CloseDatabase()
+                If OD.State = "open" Then Exit Sub
             End If
             SD.State = "open"                                                                               'modify right state
             ' Needs an item selected in lvwDatabase. Without one, SelectedItems(0) throws.
@@ -256,6 +257,8 @@ Partial Public Class frmMain
     ''' encrypted again only if heslo is set.
     ''' </summary>
     Private Sub CloseDatabase()
+        ' Articles with an empty or repeated title are marked and the database stays open.
+        If Not checkBiography() Then TabControl.SelectedTab = tbpBio : Exit Sub
         TabControl.Enabled = False                                                                          'disable TabControl
         Inform(If(bLge, "Ukládání databáze...", "Saving database..."), 0)                                   'info message
         Me.Cursor = Cursors.WaitCursor                                                                      'change cursor

@@ -271,10 +271,10 @@ Partial Public Class frmMain
         cmsPrint.Show(cmdPrint, New Drawing.Point) 'Show context menu next to the button
     End Sub
 
-    Private Sub cmiList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmiList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiList.Click
         Tisk("FindAlbum")
     End Sub
-    Private Sub cmiItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmiItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiItems.Click
         Dim ArrSerNum As New ArrayList
         For Each r As dsLoadA.AlbaRow In DsLoad.Alba
             ArrSerNum.Add(r.SerNum)

@@ -371,7 +371,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdPlayS_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmdPlayS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdPlayS.Click
         Dim sou As String = getCurrentRow(DsLoad.Skladby)("Music").ToString
         If txtPlayer.Text = "" Then
             ' The path is wrapped in quotes so that spaces in it survive. Any player text is used

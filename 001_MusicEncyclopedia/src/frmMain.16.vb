@@ -1,5 +1,4 @@
 Imports System.Reflection.Assembly
-Imports System.String
 Imports System.GC
 Imports System.Runtime.InteropServices
 Imports System.Drawing.Color
@@ -38,7 +37,7 @@ Partial Public Class frmMain
         Inform(If(bLge, "Vlastník odstraněn.", "Owner was removed."))
 
     End Sub
-    Private Sub cmdGoO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGoO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGoO.Click
         RunLink()
 
     End Sub

@@ -71,6 +71,163 @@ Partial Public Class frmMain
     Public Delegate Sub SetTextCallback(ByVal TextControl As Control, ByVal Text As String)
     Public Delegate Sub pbrCallback(ByVal Vlastnost As String, ByVal Hodnota As Integer)
 
+    ''' <summary>
+    ''' Level 0 starts a new report under a heading, 1 and 2 add report lines, 3 an error and 4 a
+    ''' file message; every level shows the text in the status line, -1 only there.
+    ''' </summary>
+    Public Sub Inform(ByVal Text As String, Optional ByVal Level As Integer = -1)
+        Select Case Level
+            Case 0
+                Report = Text & NR & New String("="c, Len(Text)) & NR
+            Case 1
+                Report &= Text & NR
+            Case 2, 4
+                Report &= "   " & Text & NR
+            Case 3
+                Report &= "   !!! " & Text & NR
+        End Select
+        SetText(lblInfo, Text)
+    End Sub
+    Private Sub SetText(ByVal TextControl As Control, ByVal Text As String)
+        If TextControl.InvokeRequired Then
+            Me.Invoke(New SetTextCallback(AddressOf SetText), TextControl, Text)
+        Else
+            TextControl.Text = Text
+        End If
+    End Sub
+    ''' <summary>
+    ''' "val" sets the value, "max" the maximum and "+" moves the bar on by Hodnota.
+    ''' </summary>
+    Public Sub Progress(ByVal Vlastnost As String, ByVal Hodnota As Integer)
+        If pbr.InvokeRequired Then
+            Me.Invoke(New pbrCallback(AddressOf Progress), Vlastnost, Hodnota)
+            Exit Sub
+        End If
+        Select Case Vlastnost
+            Case "val" : pbr.Value = Hodnota
+            Case "max" : pbr.Maximum = Hodnota
+            Case "+" : pbr.Increment(Hodnota)
+        End Select
+    End Sub
+    Public Sub ListViewAdd(ByVal lvw As ListView, ByVal Item As ListViewItem)
+        If lvw.InvokeRequired Then
+            Me.Invoke(New ListViewAddCallback(AddressOf ListViewAdd), lvw, Item)
+        Else
+            lvw.Items.Add(Item)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The current row of a grid bound to the table; an empty table gives a new detached row whose
+    ''' fields are all DBNull.
+    ''' </summary>
+    Private Function getCurrentRow(ByVal Table As DataTable) As DataRow
+        With Me.BindingContext(Table)
+            If .Position < 0 Then Return Table.NewRow()
+            Return CType(.Current, DataRowView).Row
+        End With
+    End Function
+    Private Function getCurrAlbumRow(ByVal TableName As String) As DataRow
+        Return CType(Me.BindingContext(DsEncyklopedie, TableName).Current, DataRowView).Row
+    End Function
+    ''' <summary>
+    ''' Counts the rows, deleted ones aside, whose Column1 holds Value1 and, unless Column2 is empty,
+    ''' whose Column2 holds Value2. Text is compared by the table's own case rule.
+    ''' </summary>
+    Private Function getNumRows(ByVal Table As DataTable, ByVal Column1 As String, ByVal Value1 As Object, ByVal Column2 As String, ByVal Value2 As Object) As Integer
+        For Each row As DataRow In Table.Rows
+            If row.RowState = DataRowState.Deleted Then Continue For
+            If String.Compare(row(Column1).ToString, Value1.ToString, Not Table.CaseSensitive) <> 0 Then Continue For
+            If Column2 <> "" AndAlso String.Compare(row(Column2).ToString, Value2.ToString, Not Table.CaseSensitive) <> 0 Then Continue For
+            getNumRows += 1
+        Next
+    End Function
+    Private Sub listPosition(ByVal Grid As DataGrid, ByVal Table As DataTable, ByVal Posun As Integer)
+        Me.BindingContext(Table).Position += Posun
+        Grid.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Pictures are stored in the database as the bytes of an image file; DBNull gives Nothing.
+    ''' </summary>
+    Private Function ItemToImage(ByVal Item As Object) As Image
+        If IsDBNull(Item) OrElse IsNothing(Item) Then Return Nothing
+        Return Image.FromStream(New MemoryStream(CType(Item, Byte())))
+    End Function
+    Private Function FileToByte(ByVal FullName As String) As Byte()
+        Return File.ReadAllBytes(FullName)
+    End Function
+    Private Function PicToByte(ByVal Pic As PictureBox) As Byte()
+        Dim ms As New MemoryStream
+        Pic.Image.Save(ms, Imaging.ImageFormat.Png)
+        Return ms.ToArray
+    End Function
+    ''' <summary>
+    ''' Asks for a picture file; Cancel gives "".
+    ''' </summary>
+    Private Function OpenPictureBox() As String
+        Dim ofd As New OpenFileDialog
+        ofd.Title = If(bLge, "Vložit obrázek", "Insert picture")
+        ofd.Filter = If(bLge, "obrázky", "pictures") & "|*.jpg;*.jpeg;*.gif;*.png;*.bmp"
+        ofd.CheckFileExists = True
+        If ofd.ShowDialog(Me) = DialogResult.OK Then Return ofd.FileName
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Prints through the PrintPage method of the kind, from its first line: pLine "(SP)" and
+    ''' Pages 0 start a job.
+    ''' </summary>
+    Private Sub Tisk(ByVal Kind As String)
+        Dim PrintPage As PrintPageEventHandler = Nothing
+        Select Case Kind
+            Case "FindAlbum" : PrintPage = AddressOf PrintDocument_PrintPageFindAlbum
+            Case "Album" : PrintPage = AddressOf PrintDocument_PrintPageAlbum
+            Case "FindLyric" : PrintPage = AddressOf PrintDocument_PrintPageFindLyric
+            Case "Lyric" : PrintPage = AddressOf PrintDocument_PrintPageLyric
+            Case "Band" : PrintPage = AddressOf PrintDocument_PrintPageBand
+            Case "Bio" : PrintPage = AddressOf PrintDocument_PrintPageBio
+        End Select
+        AddHandler PrintDocument.PrintPage, PrintPage
+        Pages = 0
+        pLine = "(SP)"
+        pd.Document = PrintDocument
+        If pd.ShowDialog(Me) = DialogResult.OK Then
+            Try
+                PrintDocument.Print()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, ex.Source)
+            End Try
+        End If
+        RemoveHandler PrintDocument.PrintPage, PrintPage
+    End Sub
+
+    ''' <summary>
+    ''' A web address or a mail address; RunLink adds the missing "http://" or "mailto:".
+    ''' </summary>
+    Private Function isHyperLink(ByVal Text As String) As Boolean
+        Dim s As String = LCase(Trim(Text))
+        Return s.StartsWith("http") Or s.StartsWith("www") Or s.StartsWith("mailto") Or s.Contains("@")
+    End Function
+    ''' <summary>
+    ''' Asks for the text, memFind keeping the last one, and selects its next occurrence after the
+    ''' selection.
+    ''' </summary>
+    Private Sub FindText(ByVal Box As TextBox)
+        memFind = InputBox(If(bLge, "Vložte hledaný text:", "Enter text to find:"), If(bLge, "Najít", "Find"), memFind)
+        If memFind = "" Then Exit Sub
+        Dim n As Integer = InStr(Box.SelectionStart + Box.SelectionLength + 1, Box.Text, memFind, CompareMethod.Text)
+        If n = 0 Then
+            Inform(If(bLge, "Text nenalezen: ", "Text not found: ") & memFind, -1)
+        Else
+            Box.Focus()
+            Box.SelectionStart = n - 1
+            Box.SelectionLength = Len(memFind)
+            Box.ScrollToCaret()
+            Inform(If(bLge, "Text nalezen: ", "Text found: ") & memFind, -1)
+        End If
+    End Sub
+
 #End Region
 
 #Region "Members"
@@ -365,7 +522,7 @@ Partial Public Class frmMain
 
 #Region "Other stuff"
 
-    Private Sub llbLingua_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub llbLingua_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbLingua.LinkClicked
         With New frmLingua
             .ShowDialog(Me)
         End With

@@ -17,6 +17,10 @@ Module modMain
     Public Colors(2) As ColorTheme
     Public a As Integer
     Public dbver As Integer
+    ''' <summary>
+    ''' The print position below the page header that frmPrint moves down line by line.
+    ''' </summary>
+    Public y As Integer
     Public bLge As Boolean
     ''' <summary>
     ''' A Structure is a value type, so assigning SD to OD copies every field rather than sharing
@@ -139,23 +143,23 @@ Module modMain
         GetArguments = Args
     End Function
     ''' <summary>
-    ''' ByRef: the caller's variable is overwritten with the stripped path. C:\Music\a.txt gives
-    ''' a.txt; a path ending in "\" gives "".
+    ''' ByRef: the caller's variable is overwritten with the stripped path. C:\Music\a.txt and
+    ''' /music/a.txt give a.txt; a path ending in "\" gives "".
     ''' </summary>
     Public Function GetName(ByRef FullNamePath As String) As String
         If FullNamePath = "" Then Return ""
         FullNamePath = StringRemoveQuotationMarks(FullNamePath)
-        Dim slasher As String() = Split(FullNamePath, CType("\".ToCharArray(), Char()))
+        Dim slasher As String() = FullNamePath.Split("\/".ToCharArray())
         GetName = slasher(UBound(slasher))
     End Function
     ''' <summary>
-    ''' Returns the folder without a trailing backslash, so C:\Music\a.txt gives C:\Music. The path
-    ''' must contain a backslash, otherwise Left receives -1 and throws.
+    ''' Returns the folder without a trailing separator, so C:\Music\a.txt gives C:\Music. The path
+    ''' must contain a backslash or a slash, otherwise Left receives -1 and throws.
     ''' </summary>
     Public Function GetPath(ByRef FullNamePath As String) As String
         If FullNamePath = "" Then Return ""
         FullNamePath = StringRemoveQuotationMarks(FullNamePath)
-        GetPath = Left(FullNamePath, FullNamePath.LastIndexOf("\"))
+        GetPath = Left(FullNamePath, FullNamePath.LastIndexOfAny("\/".ToCharArray()))
     End Function
     ''' <summary>
     ''' Drops / * . \ ! ? : " &gt; and &lt;, so "My.Song?" becomes "MySong"; every other character
@@ -279,8 +283,7 @@ Module modMain
     ''' <summary>
     ''' Quoted input is reduced to the text between the first two quotes, so "C:\a b\x.exe" /q gives
     ''' C:\a b\x.exe. Then, unless the text contains "//" (as a URL does), it is cut before the
-    ''' first "/", which also drops the character in front of it: C:\x.exe /q gives C:\x.exe. Text
-    ''' starting with "/" yields length -1 and throws.
+    ''' first " /", a switch: C:\x.exe /q gives C:\x.exe, and /home/x.exe stays a path.
     ''' </summary>
     Public Function StringRemoveQuotationMarks(ByVal Text As String) As String
         Dim iNumb As Integer = Text.IndexOf(""""c)
@@ -289,8 +292,8 @@ Module modMain
         If Not iNumb = -1 Then Text = Text.Substring(0, iNumb)
         iNumb = Text.IndexOf("//")
         If iNumb = -1 Then
-            iNumb = Text.IndexOf("/")
-            If Not iNumb = -1 Then Text = Text.Substring(0, iNumb - 1)
+            iNumb = Text.IndexOf(" /")
+            If Not iNumb = -1 Then Text = Text.Substring(0, iNumb)
         End If
         Return Text
     End Function
