@@ -1,0 +1,145 @@
+Imports System.Threading
+Imports Music_Encyclopedia
+
+''' <summary>
+''' Runs the program's main window in the test process as a user would: on its own UI thread, in a
+''' fresh data folder, with its modal dialogs answered by clicking their buttons.
+''' </summary>
+Module Harness
+
+    ''' <summary>The data folder of the test: the home folder holds "Music Encyclopedia".</summary>
+    Public Home As String
+
+    Public ReadOnly Property DataFolder As String
+        Get
+            Return Path.Combine(Home, "Music Encyclopedia")
+        End Get
+    End Property
+
+    Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private UI As Thread
+
+    ''' <summary>
+    ''' Runs the body on the one UI thread of the tests and waits for it; what it throws fails the
+    ''' test. The windows it leaves open are closed.
+    ''' </summary>
+    Sub OnUIThread(ByVal Body As Action)
+        If UI Is Nothing Then
+            UI = New Thread(Sub()
+                                For Each Job As Action In Work.GetConsumingEnumerable
+                                    Job()
+                                Next
+                            End Sub)
+            UI.IsBackground = True
+            UI.SetApartmentState(ApartmentState.STA)
+            UI.Start()
+        End If
+        Dim Failure As Exception = Nothing
+        Dim Done As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Try
+                         Body()
+                     Catch ex As Exception
+                         Failure = ex
+                     Finally
+                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                             f.Dispose()
+                         Next
+                         Done.Set()
+                     End Try
+                 End Sub)
+        Done.Wait()
+        If Failure IsNot Nothing Then Throw New Exception(Failure.ToString, Failure)
+    End Sub
+
+    ''' <summary>An empty data folder in the tests' home folder (test.runsettings), with the
+    ''' language saved as frmLingua saves it.</summary>
+    Sub NewHome(Optional ByVal Lingua As String = "English")
+        Home = Environment.GetEnvironmentVariable("HOME")
+        If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
+        Directory.CreateDirectory(DataFolder)
+        SaveSetting("MusicEncyclopedia", "Setting", "Language", Lingua)
+        modMain.CLdBase = ""
+        modMain.OD = Nothing
+        modMain.SD = Nothing
+        ReDim modMain.Colors(2)
+    End Sub
+
+    ''' <summary>Starts the main window as My.Application does and waits for the list.</summary>
+    Function StartProgram() As frmMain
+        Dim f As frmMain = Music_Encyclopedia.My.MyProject.Forms.frmMain
+        f.Show()
+        WaitFor(Function() f.TabControl.Enabled)
+        Return f
+    End Function
+
+    ''' <summary>Pumps the window's messages until the condition holds.</summary>
+    Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
+        Dim Limit As Date = Now.AddSeconds(Seconds)
+        Do Until Condition()
+            If Now > Limit Then Throw New TimeoutException("The window did not get there in time; open: " &
+                String.Join(" | ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Text & ": " & String.Join(", ", Controls(Of Control)(f).Where(Function(c) TypeOf c Is Label).Select(Function(c) c.Text)))))
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next modal dialogs in turn, one step each, while the caller's action runs.
+    ''' Every step must be used up.
+    ''' </summary>
+    Sub Answering(ByVal Action As Action, ByVal ParamArray Steps() As Action(Of Form))
+        Dim Queue As New Queue(Of Action(Of Form))(Steps)
+        Dim Answered As New HashSet(Of Form)
+        Dim Timer As New System.Windows.Forms.Timer With {.Interval = 150}
+        AddHandler Timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f) AndAlso Queue.Count > 0 Then
+                                           Answered.Add(f)
+                                           Queue.Dequeue()(f)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        Timer.Start()
+        Try
+            Action()
+            WaitFor(Function() Queue.Count = 0, 20)
+        Finally
+            Timer.Stop()
+        End Try
+    End Sub
+
+    Function Controls(Of T As Control)(ByVal Parent As Control) As IEnumerable(Of T)
+        Dim Found As New List(Of T)
+        For Each c As Control In Parent.Controls
+            If TypeOf c Is T Then Found.Add(CType(c, T))
+            Found.AddRange(Controls(Of T)(c))
+        Next
+        Return Found
+    End Function
+
+    ''' <summary>Clicks the button of the dialog with this caption.</summary>
+    Function Click(ByVal Caption As String) As Action(Of Form)
+        Return Sub(f) Controls(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = Caption).PerformClick()
+    End Function
+
+    ''' <summary>Types the text into the dialog's first box (an input box or the file name of a
+    ''' file dialog) and clicks the button.</summary>
+    Function Type(ByVal Text As String, ByVal Caption As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim Box As Control = Controls(Of TextBox)(f).Cast(Of Control).Concat(Controls(Of ComboBox)(f)).First()
+                   Box.Text = Text
+                   Click(Caption)(f)
+               End Sub
+    End Function
+
+    ''' <summary>Keeps the dialog's text, then clicks the button.</summary>
+    Function Read(ByVal Into As List(Of String), ByVal Caption As String) As Action(Of Form)
+        Return Sub(f)
+                   Into.Add(f.Text & vbLf & String.Join(vbLf, Controls(Of Control)(f).Select(Function(c) c.Text)))
+                   Click(Caption)(f)
+               End Sub
+    End Function
+
+End Module
