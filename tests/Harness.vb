@@ -58,6 +58,11 @@ Module Harness
         Home = Environment.GetEnvironmentVariable("HOME")
         If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
         Directory.CreateDirectory(DataFolder)
+        ' The host stand-ins come first on the PATH: Mono hands a link to xdg-open.
+        Dim Hosts As String = Path.Combine(Home, "hosts")
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Hosts) Then
+            Environment.SetEnvironmentVariable("PATH", Hosts & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
         SaveSetting("MusicEncyclopedia", "Setting", "Language", Lingua)
         modMain.CLdBase = ""
         modMain.OD = Nothing
@@ -72,6 +77,52 @@ Module Harness
         WaitFor(Function() f.TabControl.Enabled)
         Return f
     End Function
+
+    ''' <summary>Selects the database in the list and opens it with the Open button.</summary>
+    Sub OpenDatabase(ByVal f As frmMain, ByVal Artist As String)
+        f.lvwDatabase.Items.Cast(Of ListViewItem).First(Function(i) i.Text = Artist).Selected = True
+        f.cmdOpen.PerformClick()
+        WaitFor(Function() f.TabControl.Enabled)
+    End Sub
+
+    ''' <summary>A small program standing in for a host program (a player, the program that opens
+    ''' a link): it writes its arguments into a file of the home folder named after it.</summary>
+    Function HostStandIn(ByVal Name As String) As String
+        Dim Script As String = Path.Combine(Home, "hosts", Name)
+        Directory.CreateDirectory(Path.GetDirectoryName(Script))
+        File.WriteAllText(Script, "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Said(Name) & """" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x """ & Script & """") With {.UseShellExecute = False}).WaitForExit()
+        File.Delete(Said(Name))
+        Return Script
+    End Function
+
+    ''' <summary>
+    ''' Mono 6.8 finds xdg-open for a link but then gives up without starting it, so a link opens
+    ''' only as a program of that name on the PATH: the stand-in of the link is put there.
+    ''' </summary>
+    Sub LinkStandIn(ByVal Link As String)
+        HostStandIn(Link)
+    End Sub
+
+    Private Function Said(ByVal Name As String) As String
+        Return Path.Combine(Home, Path.GetFileName(Name) & ".txt")
+    End Function
+
+    ''' <summary>What the host stand-in was started with, once it has been.</summary>
+    Function HostArguments(ByVal Name As String) As String
+        WaitFor(Function() File.Exists(Said(Name)) AndAlso File.ReadAllText(Said(Name)).EndsWith(vbLf))
+        Return File.ReadAllText(Said(Name)).Trim
+    End Function
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a label or a link.</summary>
+    Sub ClickOn(ByVal Target As Control)
+        If TypeOf Target Is LinkLabel Then
+            Dim Link As LinkLabel = CType(Target, LinkLabel)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+        End If
+    End Sub
 
     ''' <summary>Pumps the window's messages until the condition holds.</summary>
     Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)

@@ -6,7 +6,7 @@ Module TestData
     Function NewDatabase(ByVal Artist As String, Optional ByVal Folder As String = Nothing) As String
         Dim File As String = Path.Combine(If(Folder, DataFolder), Artist & ".hes")
         Using ds As New dsAlbum
-            ds.Main.AddMainRow("", "", "/tmp/player", 1, "", Artist, 413, "Founder of " & Artist, New Date(2004, 3, 5), New Date(2004, 3, 5), Nothing)
+            ds.Main.AddMainRow("", "mail@" & Artist & ".example", "/tmp/player", 1, "", Artist, 413, "Founder of " & Artist, New Date(2004, 3, 5), New Date(2004, 3, 5), Nothing)
             Dim Album = ds.Alba.AddAlbaRow("First", "", "", "", "LP", "", Nothing, "", "", 1999, "CD-1", False)
             ds.Skladby.AddSkladbyRow("", "3:45", 1, Album, "Opening", "")
             ds.Skladby.AddSkladbyRow("", "4:15", 2, Album, "Closing", "")

@@ -90,7 +90,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub SetText(ByVal TextControl As Control, ByVal Text As String)
         If TextControl.InvokeRequired Then
-            Me.Invoke(New SetTextCallback(AddressOf SetText), TextControl, Text)
+            TextControl.Invoke(New SetTextCallback(AddressOf SetText), TextControl, Text)
         Else
             TextControl.Text = Text
         End If
@@ -100,7 +100,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub Progress(ByVal Vlastnost As String, ByVal Hodnota As Integer)
         If pbr.InvokeRequired Then
-            Me.Invoke(New pbrCallback(AddressOf Progress), Vlastnost, Hodnota)
+            pbr.Invoke(New pbrCallback(AddressOf Progress), Vlastnost, Hodnota)
             Exit Sub
         End If
         Select Case Vlastnost
@@ -111,7 +111,7 @@ Partial Public Class frmMain
     End Sub
     Public Sub ListViewAdd(ByVal lvw As ListView, ByVal Item As ListViewItem)
         If lvw.InvokeRequired Then
-            Me.Invoke(New ListViewAddCallback(AddressOf ListViewAdd), lvw, Item)
+            lvw.Invoke(New ListViewAddCallback(AddressOf ListViewAdd), lvw, Item)
         Else
             lvw.Items.Add(Item)
         End If

@@ -194,10 +194,10 @@ Module modMain
     Public Sub LaunchProcess(ByVal FullPath As String)
         Dim StartProg As ProcessStartInfo = New ProcessStartInfo
         StartProg.FileName = StringRemoveQuotationMarks(FullPath)
-        ' Arguments are read before GetName runs, because GetName takes FullPath ByRef and strips
-        ' the arguments from it.
+        ' Arguments are read before GetPath runs, because GetPath takes FullPath ByRef and strips
+        ' the arguments from it. The program starts in its own folder.
         StartProg.Arguments = GetArguments(FullPath)
-        StartProg.WorkingDirectory = GetName(FullPath)
+        StartProg.WorkingDirectory = GetPath(FullPath)
         Try
             Process.Start(StartProg)
         Catch ex As Exception
