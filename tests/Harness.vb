@@ -137,20 +137,28 @@ Module Harness
 
     ''' <summary>
     ''' Answers the next modal dialogs in turn, one step each, while the caller's action runs.
-    ''' Every step must be used up.
+    ''' Every step must be used up; a dialog still open 15 s after the last step is closed and
+    ''' fails the test.
     ''' </summary>
     Sub Answering(ByVal Action As Action, ByVal ParamArray Steps() As Action(Of Form))
         Dim Queue As New Queue(Of Action(Of Form))(Steps)
         Dim Answered As New HashSet(Of Form)
+        Dim Idle As Integer
+        Dim Stuck As String = Nothing
         Dim Timer As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler Timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f) AndAlso Queue.Count > 0 Then
-                                           Answered.Add(f)
-                                           Queue.Dequeue()(f)
-                                           Exit For
+                                   Dim Dialogs = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso Not TypeOf f Is frmMain).ToList
+                                   Dim NewOne = Dialogs.FirstOrDefault(Function(f) Not Answered.Contains(f))
+                                   If NewOne IsNot Nothing AndAlso Queue.Count > 0 Then
+                                       Answered.Add(NewOne)
+                                       Queue.Dequeue()(NewOne)
+                                   ElseIf Dialogs.Count > 0 AndAlso Queue.Count = 0 Then
+                                       Idle += 1
+                                       If Idle > 100 Then
+                                           Stuck = Dialogs(0).Text
+                                           Dialogs.ForEach(Sub(f) f.Close())
                                        End If
-                                   Next
+                                   End If
                                End Sub
         Timer.Start()
         Try
@@ -159,6 +167,7 @@ Module Harness
         Finally
             Timer.Stop()
         End Try
+        If Stuck IsNot Nothing Then Throw New InvalidOperationException("A dialog was left open: " & Stuck)
     End Sub
 
     Function Controls(Of T As Control)(ByVal Parent As Control) As IEnumerable(Of T)
@@ -179,7 +188,7 @@ Module Harness
     ''' file dialog) and clicks the button.</summary>
     Function Type(ByVal Text As String, ByVal Caption As String) As Action(Of Form)
         Return Sub(f)
-                   Dim Box As Control = Controls(Of TextBox)(f).Cast(Of Control).Concat(Controls(Of ComboBox)(f)).First()
+                   Dim Box As Control = Controls(Of ComboBox)(f).Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Cast(Of Control).Concat(Controls(Of TextBox)(f)).First()
                    Box.Text = Text
                    Click(Caption)(f)
                End Sub
