@@ -189,10 +189,10 @@ Partial Public Class frmMain
         End If
         Inform(If(bLge, "Vytváření nové databáze...", "Creating new database..."), 1)
 
-        ' This check runs on the value already passed through Cipher. An empty password is
-        ' replaced by the founding date as day.month.year without leading zeros plus dbPassword.
-        ' For example, 5 March 2004 gives "5.3.2004".
-        If dsNew.Main(0).heslo = "" Then
+        ' This check runs on the value already passed through Cipher. A database with a password is
+        ' encrypted, as closing one does, with the founding date as day.month.year without leading
+        ' zeros plus dbPassword. For example, 5 March 2004 gives "5.3.2004".
+        If dsNew.Main(0).heslo <> "" Then
             iText = CStr(dsNew.Main(0).zalozeno.Day) & "." & CStr(dsNew.Main(0).zalozeno.Month) & "." & CStr(dsNew.Main(0).zalozeno.Year)
             SE.Password = iText & dbPassword : EncryptDatabase(dsNew, True)
         End If
