@@ -124,6 +124,35 @@ Module Harness
         End If
     End Sub
 
+    ''' <summary>Raises a control's event through its protected On... method, as a user's mouse
+    ''' or keyboard does: Raise(grid, "OnDoubleClick", EventArgs.Empty).</summary>
+    Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {Args})
+    End Sub
+
+    ''' <summary>Types into a bound box and leaves it: leaving validates the box, which carries the
+    ''' text into the database row.</summary>
+    Sub Typed(ByVal Box As Control, ByVal Text As String)
+        Box.Text = Text
+        Raise(Box, "OnValidating", New ComponentModel.CancelEventArgs)
+        Raise(Box, "OnValidated", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>A double-click with the left button on a grid.</summary>
+    Sub DoubleClickOn(ByVal Grid As DataGrid)
+        Raise(Grid, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(Grid, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>A small picture file for the picture dialogs.</summary>
+    Function PictureFile() As String
+        Dim File As String = Path.Combine(Home, "picture.png")
+        Using Picture As New Drawing.Bitmap(120, 120)
+            Picture.Save(File, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return File
+    End Function
+
     ''' <summary>Pumps the window's messages until the condition holds.</summary>
     Sub WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30)
         Dim Limit As Date = Now.AddSeconds(Seconds)

@@ -398,7 +398,8 @@ Partial Public Class frmMain
         ' Runs after getControl, so the admin fields keep the locked or unlocked colours from
         ' lockUser.
         lockUser(OD.Unlock)
-        dgColor.Select(1)
+        ' The preview grid shows a selected row only when it has one to select.
+        If dgColor.VisibleRowCount > 1 Then dgColor.Select(1)
 
         lblBackWindow.BackColor = SelCol.WindowColor
         lblFontWindow.BackColor = SelCol.FontWindowColor

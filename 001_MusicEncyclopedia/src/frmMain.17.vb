@@ -284,6 +284,9 @@ Partial Public Class frmMain
             ' The row is deleted before the combo boxes change, while .Text still names its
             ' language.
             getRowLingua(.Text).Delete()
+            ' Removing the shown language must not load it again (Mono reports the removal as a
+            ' change of selection).
+            offCBO = True
             For N As Integer = 0 To .Items.Count - 1
                 If CStr(.Items.Item(N)) = .Text Then
                     ' Removes the same index from cboLingua1, so both combo boxes must list the
@@ -293,6 +296,7 @@ Partial Public Class frmMain
                     Exit For
                 End If
             Next
+            offCBO = False
             ONOFF(2, False)
             ' If the first side is empty too, nothing is left to edit.
             If cboLingua1.Text = "" Then ONOFF(1, False)
