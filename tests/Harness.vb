@@ -56,9 +56,12 @@ Module Harness
     ''' language saved as frmLingua saves it.</summary>
     Sub NewHome(Optional ByVal Lingua As String = "English")
         Home = Environment.GetEnvironmentVariable("HOME")
-        If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
+        Directory.CreateDirectory(Home)
+        For Each Folder As String In Directory.GetDirectories(Home).Where(Function(d) Path.GetFileName(d) <> ".mono")
+            Directory.Delete(Folder, True)
+        Next
         Directory.CreateDirectory(DataFolder)
-        ' The host stand-ins come first on the PATH: Mono hands a link to xdg-open.
+        ' The host stand-ins come first on the PATH, where Mono looks for a link (see LinkStandIn).
         Dim Hosts As String = Path.Combine(Home, "hosts")
         If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Hosts) Then
             Environment.SetEnvironmentVariable("PATH", Hosts & ":" & Environment.GetEnvironmentVariable("PATH"))
