@@ -213,7 +213,11 @@ Module Harness
 
     ''' <summary>Clicks the button of the dialog with this caption.</summary>
     Function Click(ByVal Caption As String) As Action(Of Form)
-        Return Sub(f) Controls(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = Caption).PerformClick()
+        Return Sub(f)
+                   Dim Button As Button = Controls(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = Caption)
+                   ' Clicked after the timer's tick, so a dialog that the click opens is answered too.
+                   f.BeginInvoke(New MethodInvoker(AddressOf Button.PerformClick))
+               End Sub
     End Function
 
     ''' <summary>Types the text into the dialog's first box (an input box or the file name of a
