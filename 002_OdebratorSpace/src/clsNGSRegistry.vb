@@ -363,7 +363,7 @@ Module clsNGSRegistry
             ' The extension is released only while it still points to this type, so an association
             ' taken over by another program is kept.
             If QueryRegValue(0, Extension, "") = Title Then
-                DeleteValue(0, Extension, "")
+                DeleteRegKey(0, Extension)
             End If
             DeleteRegKey(0, Title)
 
