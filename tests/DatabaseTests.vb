@@ -30,8 +30,7 @@ Public Class DatabaseTests
         OnUIThread(Sub()
                        NewHome()
                        File = NewDatabase("Band")
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpAdmin
                        f.chkNew.Checked = True
                        f.txtNew.Text = "secret"
@@ -111,16 +110,9 @@ Public Class DatabaseTests
         Dim Report As New List(Of String)
         OnUIThread(Sub()
                        NewHome()
-                       Using ds = ReadDatabase(NewDatabase("Band"))
-                           Dim Album = ds.Alba.AddAlbaRow("Second", "", "", "", "LP", "", Nothing, "", "", 2001, "CD-2", True)
-                           ds.Skladby.AddSkladbyRow("", "2:00", 1, Album, "New Song", "")
-                           ds.Owners.AddOwnersRow("", "Owner Two", Album)
-                           ds.Texty.AddTextyRow("Czech", "Slova", "Opening", "Otevření")
-                           ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
-                       End Using
+                       NewDatabaseOfTwoAlbums("Band")
                        Target = NewDatabase("Target")
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.lvwDatabase.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Target").Selected = True
                        Answering(Sub()
                                      f.cmdMerge.PerformClick()

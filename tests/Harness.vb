@@ -81,6 +81,13 @@ Module Harness
         Return f
     End Function
 
+    ''' <summary>Starts the program and opens the database.</summary>
+    Function StartAndOpen(ByVal Artist As String) As frmMain
+        Dim f = StartProgram()
+        OpenDatabase(f, Artist)
+        Return f
+    End Function
+
     ''' <summary>Selects the database in the list and opens it with the Open button.</summary>
     Sub OpenDatabase(ByVal f As frmMain, ByVal Artist As String)
         f.lvwDatabase.Items.Cast(Of ListViewItem).First(Function(i) i.Text = Artist).Selected = True

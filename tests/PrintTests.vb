@@ -30,8 +30,7 @@ Public Class PrintTests
 
     Private Shared Function Opened() As frmMain
         NewDatabase("Band")
-        Dim f = StartProgram()
-        OpenDatabase(f, "Band")
+        Dim f = StartAndOpen("Band")
         Return f
     End Function
 
@@ -124,8 +123,7 @@ Public Class PrintTests
                            ds.Biography(0).Bio = String.Join(vbCrLf, Enumerable.Range(1, 80).Select(Function(n) "Line " & n))
                            ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
                        End Using
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpBio
                        Dim Pages As String() = Printed(Sub() f.cmdPrintBio.PerformClick()).Split(CChar(vbFormFeed)).Where(Function(p) p.Trim <> "").ToArray
                        Assert.Equal(2, Pages.Length)

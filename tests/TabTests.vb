@@ -3,18 +3,10 @@ Imports Music_Encyclopedia
 ''' <summary>The jobs of the tabs that need an open database, run on a database the test makes.</summary>
 Public Class TabTests
 
-    ''' <summary>Band.hes with a second album, song, owner and a Czech translation, opened.</summary>
+    ''' <summary>Band.hes of two albums, opened.</summary>
     Private Shared Function Opened() As frmMain
-        Using ds = ReadDatabase(NewDatabase("Band"))
-            Dim Album = ds.Alba.AddAlbaRow("Second", "", "", "", "EP", "", Nothing, "", "", 2001, "CD-2", True)
-            ds.Skladby.AddSkladbyRow("", "2:00", 1, Album, "New Song", "")
-            ds.Owners.AddOwnersRow("", "Owner Two", Album)
-            ds.Texty.AddTextyRow("Czech", "Slova otevření", "Opening", "Otevření")
-            ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
-        End Using
-        Dim f = StartProgram()
-        OpenDatabase(f, "Band")
-        Return f
+        NewDatabaseOfTwoAlbums("Band")
+        Return StartAndOpen("Band")
     End Function
 
     Private Shared Function Rows(ByVal Grid As DataGrid, ByVal Column As String) As String()
@@ -212,8 +204,7 @@ Public Class TabTests
                            ds.Texty.AddTextyRow("Czech", "jedna" & vbCrLf & "dvě" & vbCrLf & "tři", "Opening", "Otevření")
                            ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
                        End Using
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpFindL
                        f.cmdFindL.PerformClick()
                        DoubleClickOn(f.dgLyric)

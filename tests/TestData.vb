@@ -19,6 +19,20 @@ Module TestData
         Return File
     End Function
 
+    ''' <summary>The database of NewDatabase with a second album CD-2, its song and owner, and a
+    ''' Czech translation of the first lyric.</summary>
+    Function NewDatabaseOfTwoAlbums(ByVal Artist As String) As String
+        Dim File As String = NewDatabase(Artist)
+        Using ds = ReadDatabase(File)
+            Dim Album = ds.Alba.AddAlbaRow("Second", "", "", "", "EP", "", Nothing, "", "", 2001, "CD-2", True)
+            ds.Skladby.AddSkladbyRow("", "2:00", 1, Album, "New Song", "")
+            ds.Owners.AddOwnersRow("", "Owner Two", Album)
+            ds.Texty.AddTextyRow("Czech", "Slova otevření", "Opening", "Otevření")
+            ds.WriteXml(File)
+        End Using
+        Return File
+    End Function
+
     Function ReadDatabase(ByVal File As String) As dsAlbum
         Dim ds As New dsAlbum
         ds.ReadXml(File)

@@ -43,8 +43,7 @@ Public Class WindowTests
         OnUIThread(Sub()
                        NewHome()
                        File = NewDatabase("Band")
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpAdmin
                        f.txtFounder.Text = "Someone Else"
                        f.cmdSave.PerformClick()
@@ -66,8 +65,7 @@ Public Class WindowTests
                            ds.Skladby(0).Music = Song
                            ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
                        End Using
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpAlbum
                        f.tbcAlbum.SelectedTab = f.tbpSongs
                        f.cmdPlayS.PerformClick()
@@ -81,8 +79,7 @@ Public Class WindowTests
                        NewHome()
                        LinkStandIn("http://www.owner.example")
                        NewDatabase("Band")
-                       Dim f = StartProgram()
-                       OpenDatabase(f, "Band")
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpAlbum
                        f.tbcAlbum.SelectedTab = f.tbpOwners
                        f.cmdGoO.PerformClick()

@@ -29,7 +29,7 @@ Partial Class frmReport
         Me.txtReport.Name = "txtReport"
         Me.txtReport.ReadOnly = True
         Me.txtReport.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.txtReport.Size = New System.Drawing.Size(476, 320)
+        Me.txtReport.Size = New System.Drawing.Size(676, 340)
         Me.txtReport.TabIndex = 0
         Me.txtReport.WordWrap = False
         '
@@ -37,7 +37,7 @@ Partial Class frmReport
         '
         Me.cmdOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.cmdOK.Location = New System.Drawing.Point(409, 336)
+        Me.cmdOK.Location = New System.Drawing.Point(609, 356)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(75, 23)
         Me.cmdOK.TabIndex = 1
@@ -46,7 +46,7 @@ Partial Class frmReport
         'frmReport
         '
         Me.AcceptButton = Me.cmdOK
-        Me.ClientSize = New System.Drawing.Size(492, 367)
+        Me.ClientSize = New System.Drawing.Size(692, 387)
         Me.Controls.Add(Me.txtReport)
         Me.Controls.Add(Me.cmdOK)
         Me.Name = "frmReport"
