@@ -41,9 +41,11 @@ Partial Public Class frmMain
         RunLink()
 
     End Sub
-    Private Sub RunLink()
-        Dim Link As String
-        Link = getCurrentRow(DsLoad.Owners)("Contact").ToString
+    ''' <summary>
+    ''' Opens the link, by default the contact of the current owner.
+    ''' </summary>
+    Private Sub RunLink(Optional ByVal Link As String = Nothing)
+        If Link Is Nothing Then Link = getCurrentRow(DsLoad.Owners)("Contact").ToString
         If Not Link.StartsWith("http") And Link.StartsWith("www") Then Link = "http://" & Link
         If Not Link.StartsWith("mailto") And Link.Contains("@") Then Link = "mailto:" & Link
         Process.Start(Link)

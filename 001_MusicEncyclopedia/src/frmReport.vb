@@ -42,8 +42,4 @@ Public Class frmReport
         txtReport.SelectionLength = 0
         txtReport.ScrollToCaret()
     End Sub
-
-    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Me.Close()
-    End Sub
 End Class
