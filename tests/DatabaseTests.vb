@@ -135,12 +135,16 @@ Public Class DatabaseTests
                        NewDatabase("Beta")
                        NewDatabase("Alpha")
                        NewDatabase("Gamma")
+                       File.WriteAllText(Path.Combine(DataFolder, "Aaa.hes"), "damaged")
                        Dim f = StartProgram()
-                       Dim ClickColumn = Sub() GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.lvwDatabase, {New ColumnClickEventArgs(0)})
-                       ClickColumn()
-                       Assert.Equal({"Gamma:ready", "Beta:ready", "Alpha:ready"}, Listed(f))
-                       ClickColumn()
-                       Assert.Equal({"Alpha:ready", "Beta:ready", "Gamma:ready"}, Listed(f))
+                       Dim ClickColumn = Sub(Column As Integer) GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.lvwDatabase, {New ColumnClickEventArgs(Column)})
+                       ClickColumn(0)
+                       Assert.Equal({"Gamma:ready", "Beta:ready", "Alpha:ready", "Aaa.hes:error"}, Listed(f))
+                       ClickColumn(0)
+                       Assert.Equal({"Aaa.hes:error", "Alpha:ready", "Beta:ready", "Gamma:ready"}, Listed(f))
+                       ' The damaged database, now first, has no third column: it sorts as empty.
+                       ClickColumn(2)
+                       Assert.Equal("Aaa.hes:error", Listed(f).Last)
                    End Sub)
     End Sub
 

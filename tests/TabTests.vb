@@ -27,6 +27,13 @@ Public Class TabTests
                        f.txtPlayer.Text = "/usr/bin/player"
                        f.cmdSave.PerformClick()
                        Assert.Equal({"Renamed", "/usr/bin/player"}, {f.DsEncyklopedie.Main(0).umelec, f.DsEncyklopedie.Main(0).prehravac})
+                       ' The Winamp link takes the player that Winamp registered.
+                       Using Winamp = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Winamp.File\shell\enqueue\command")
+                           Winamp.SetValue("", """/bin/sh"" ""%1""")
+                       End Using
+                       ClickOn(f.llbWinamp)
+                       Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("Winamp.File")
+                       Assert.Equal("""/bin/sh""", f.txtPlayer.Text)
                    End Sub)
     End Sub
 
@@ -110,11 +117,19 @@ Public Class TabTests
                        f.cmdSaveA.PerformClick()
                        Assert.NotEqual("", f.EPD.GetError(f.txtAlbum))
                        Typed(f.txtAlbum, "Third")
+                       Typed(f.txtYear, "")
                        Answering(Sub() ClickOn(f.txtPic), Type(PictureFile(), "Open"))
                        f.cmdSaveA.PerformClick()
                        Dim Third = f.DsEncyklopedie.Alba.FindBySerNum("CD-3")
                        Assert.Equal({"Third", "LP"}, {Third.Album, Third.Kind})
                        Assert.False(Third.IsobrazekNull)
+                       ' Saved without a year, it still lets the database open and is found.
+                       f.TabControl.SelectedTab = f.tbpDatabase
+                       f.cmdOpen.PerformClick()
+                       OpenDatabase(f, "Band")
+                       f.TabControl.SelectedTab = f.tbpFindA
+                       Assert.Equal({"CD-1", "CD-2", "CD-3"}, Rows(f.dgAlbum, "SerNum"))
+                       f.TabControl.SelectedTab = f.tbpAlbum
                        Answering(Sub() f.cmdRemoveA.PerformClick(), Click("Yes"))
                        Assert.Equal(2, f.DsEncyklopedie.Alba.Count)
                    End Sub)
@@ -134,6 +149,11 @@ Public Class TabTests
                        Assert.Equal({"Finale", "Opening"}, f.DsEncyklopedie.Skladby.Cast(Of dsAlbum.SkladbyRow).Where(Function(r) r.SerNum = "CD-1").Select(Function(r) r.Song).OrderBy(Function(s) s))
                        f.cmdRemoveS.PerformClick()
                        f.cmdSaveS.PerformClick()
+                       ' The music file cell of a new song opens the file dialog.
+                       Dim NewSong = Songs.NewRow
+                       NewSong("Song") = "Encore"
+                       Songs.Rows.Add(NewSong)
+                       Answering(Sub() f.dgSongs.CurrentCell = New DataGridCell(Songs.Rows.IndexOf(NewSong), 4), Click("Cancel"))
                        Assert.Equal(1, f.DsEncyklopedie.Skladby.Cast(Of dsAlbum.SkladbyRow).Count(Function(r) r.RowState <> DataRowState.Deleted AndAlso r.SerNum = "CD-1"))
                        f.tbcAlbum.SelectedTab = f.tbpOwners
                        Dim Owners = CType(f.dgOwners.DataSource, DataTable)
@@ -201,7 +221,8 @@ Public Class TabTests
                        NewHome()
                        Using ds = ReadDatabase(NewDatabase("Band"))
                            ds.Texty(0).Lyric = "one" & vbCrLf & "two" & vbCrLf & "three"
-                           ds.Texty.AddTextyRow("Czech", "jedna" & vbCrLf & "dvě" & vbCrLf & "tři", "Opening", "Otevření")
+                           ' A lyric typed on the Lyric tab has LF line ends.
+                           ds.Texty.AddTextyRow("Czech", "jedna" & vbLf & "dvě" & vbLf & "tři", "Opening", "Otevření")
                            ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
                        End Using
                        Dim f = StartAndOpen("Band")
@@ -258,6 +279,7 @@ Public Class TabTests
                        f.cmdOpen.PerformClick()
                        Assert.Equal("open", modMain.OD.State)
                        Assert.Same(f.tbpBio, f.TabControl.SelectedTab)
+                       Assert.Equal("Error happened.", f.lblInfo.Text)
                        f.cmdRemoveBio.PerformClick()
                        f.TabControl.SelectedTab = f.tbpDatabase
                        f.cmdOpen.PerformClick()

@@ -31,10 +31,15 @@ Public Class WindowTests
             Using Memory = MemoryMappedFile.CreateFromFile(Channel, FileMode.Open), View = Memory.CreateViewAccessor()
                 View.WriteArray(0, Message, 0, Message.Length)
             End Using
-            Dim Closed As Boolean = Running.WaitForExit(15000)
-            File.WriteAllBytes(Channel, New Byte(1023) {})
-            Assert.True(Closed)
+            Assert.True(Running.WaitForExit(15000))
         End Using
+        ' The message went with the program that it closed: the next start stays open.
+        OnUIThread(Sub()
+                       Dim f = StartProgram()
+                       Dim Later As Date = Now.AddSeconds(3)
+                       WaitFor(Function() Now > Later)
+                       Assert.False(f.IsDisposed)
+                   End Sub)
     End Sub
 
     <Fact>
@@ -84,6 +89,29 @@ Public Class WindowTests
                        f.tbcAlbum.SelectedTab = f.tbpOwners
                        f.cmdGoO.PerformClick()
                        Assert.Equal("", HostArguments("http://www.owner.example"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Sub OneWheelNotchOverTheMembersOrTheArticlesMovesOneRow()
+        OnUIThread(Sub()
+                       NewHome()
+                       Using ds = ReadDatabase(NewDatabase("Band"))
+                           For Each Name As String In {"Two", "Three"}
+                               ds.Members.AddMembersRow(New Date(1970, 1, 1), "Town", "", True, "drums", "", "Member " & Name, Nothing, "single")
+                               ds.Biography.AddBiographyRow("Text", Name)
+                           Next
+                           ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
+                       End Using
+                       Dim f = StartAndOpen("Band")
+                       For Each Shown In {New With {.Tab = f.tbpBand, .Grid = f.dgMembers, .Table = CType(f.DsEncyklopedie.Members, DataTable)},
+                                          New With {.Tab = f.tbpBio, .Grid = f.dgBio, .Table = CType(f.DsEncyklopedie.Biography, DataTable)}}
+                           f.TabControl.SelectedTab = Shown.Tab
+                           ' A notch down, as the wheel sends it to the grid under the mouse.
+                           Dim Notch As Message = Message.Create(Shown.Grid.Handle, &H20A, New IntPtr(-120 << 16), IntPtr.Zero)
+                           Shown.Grid.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Shown.Grid, {Notch})
+                           Assert.Equal(1, f.BindingContext(Shown.Table).Position)
+                       Next
                    End Sub)
     End Sub
 

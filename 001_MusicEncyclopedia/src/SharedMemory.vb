@@ -12,13 +12,25 @@ Public Class SharedMemory
     Private Const Size As Integer = 1024
     Private mmf As MemoryMappedFile
     Private view As MemoryMappedViewAccessor
+    Private FilePath As String
 
     Public Sub Open(ByVal name As String)
-        Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), name & ".shm")
-        Dim fs As New FileStream(path, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.ReadWrite Or FileShare.Delete)
+        FilePath = System.IO.Path.Combine(System.IO.Path.GetTempPath(), name & ".shm")
+        Dim fs As New FileStream(FilePath, FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.ReadWrite Or FileShare.Delete)
         If fs.Length < Size Then fs.SetLength(Size)
         mmf = MemoryMappedFile.CreateFromFile(fs, Nothing, Size, MemoryMappedFileAccess.ReadWrite, Nothing, HandleInheritability.None, False)
         view = mmf.CreateViewAccessor(0, Size)
+    End Sub
+
+    ''' <summary>
+    ''' Lets the block go. On Windows a named block is gone once every program that held it has
+    ''' closed; here its file goes when this program closes, so no message is left for the next start.
+    ''' </summary>
+    Public Sub Close()
+        If view Is Nothing Then Exit Sub
+        view.Dispose()
+        mmf.Dispose()
+        File.Delete(FilePath)
     End Sub
 
     Public ReadOnly Property DataExists() As Boolean

@@ -216,9 +216,13 @@ Partial Public Class frmMain
 
     Private Sub lsvDatabase_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lvwDatabase.ColumnClick
         If lvwDatabase.Items.Count = 0 Then Return
-        ' Only the first row is sampled. If its cell parses as a date, the comparer is built with
-        ' the third argument True for the whole column.
-        Dim sortByNumeric = CBool(IIf(IsDate(lvwDatabase.Items(0).SubItems(e.Column).Text), True, False))
+        ' Only the first row that has this column is sampled (a damaged database has only its name
+        ' and state). If its cell parses as a date, the comparer is built with the third argument
+        ' True for the whole column.
+        Dim sortByNumeric As Boolean
+        For Each LI As ListViewItem In lvwDatabase.Items
+            If e.Column < LI.SubItems.Count Then sortByNumeric = IsDate(LI.SubItems(e.Column).Text) : Exit For
+        Next
 
         ' Each click flips the direction. CBool(Nothing) is False, so the first click on an
         ' untagged list passes True.

@@ -257,8 +257,9 @@ Partial Public Class frmMain
     ''' encrypted again only if heslo is set.
     ''' </summary>
     Private Sub CloseDatabase()
-        ' Articles with an empty or repeated title are marked and the database stays open.
-        If Not checkBiography() Then TabControl.SelectedTab = tbpBio : Exit Sub
+        ' Articles with an empty or repeated title are marked and the database stays open. They are
+        ' checked again on the Biography tab, so that the error replaces that tab's hint.
+        If Not checkBiography() Then TabControl.SelectedTab = tbpBio : checkBiography() : Exit Sub
         TabControl.Enabled = False                                                                          'disable TabControl
         Inform(If(bLge, "Ukládání databáze...", "Saving database..."), 0)                                   'info message
         Me.Cursor = Cursors.WaitCursor                                                                      'change cursor

@@ -487,7 +487,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub llbWinamp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbWMP.LinkClicked
+    Private Sub llbWinamp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbWMP.LinkClicked, llbWinamp.LinkClicked
         ' The link text picks the branch: "Winamp" probes the registry, and any other text checks
         ' the fixed Windows Media Player path.
         checkPlayer(CType(sender, LinkLabel).Text)

@@ -238,7 +238,7 @@ Partial Public Class frmMain
                     r = DsLoad.Alba.NewAlbaRow
                     r.Album = .Row("Album")
                     r.Kind = .Row("Kind")
-                    r.Released = .Row("Released")
+                    r("Released") = .Row("Released")
                     r.SerNum = .Row("SerNum")
                     r.Tried = .Row("Tried")
                     Dim dv As New DataView(DsEncyklopedie.Skladby)
@@ -336,7 +336,7 @@ Partial Public Class frmMain
                     a += 25
                     .DrawString(r.SerNum, Font10, Brushes.Black, 50, 150 + a)
                     .DrawString(r.Album, Font10, Brushes.Black, 245, 150 + a)
-                    .DrawString(r.Released.ToString, Font10, Brushes.Black, 485, 150 + a)
+                    .DrawString(r("Released").ToString, Font10, Brushes.Black, 485, 150 + a)
                     .DrawString(r.Kind, Font10, Brushes.Black, 565, 150 + a)
                     .DrawString(r.Songs.ToString, Font10, Brushes.Black, 670, 150 + a)
                     .DrawString(r.Tried.ToString, Font10, Brushes.Black, 730, 150 + a)
@@ -404,7 +404,7 @@ Partial Public Class frmMain
                 Dim r As dsAlbum.AlbaRow = DsEncyklopedie.Alba.NewAlbaRow
                 r.SerNum = ""
                 r.Album = drcurr("Album")
-                r.Released = drcurr("Released")
+                r("Released") = drcurr("Released")
                 r.Tried = False
                 r.Kind = drcurr("Kind")
                 r.Label = drcurr("Label")

@@ -355,7 +355,7 @@ Partial Public Class frmMain
             opf.Title = If(bLge, "Vkládání hudebního souboru", "Insert music file")
             opf.Filter = If(bLge, "zvukové soubory", "music files") & "|*.wav;*.wma;*.ogg;*.mp3;*.mid|" & If(bLge, "video soubory", "video files") & "|*.avi;*.wmv;*.mpg;*.mpeg;*.mov|" & If(bLge, "všechny soubory", "all files") & "|*.*"
             opf.CheckFileExists = True
-            If CStr(row.Item("Music")) <> "" Then
+            If row.Item("Music").ToString <> "" Then
                 Dim poloha As New DirectoryInfo(GetPath(CStr(row.Item("Music"))))
                 If poloha.Exists Then
                     opf.InitialDirectory = poloha.FullName

@@ -390,10 +390,10 @@ Partial Public Class frmMain
 
     Private Function getFirstLetterLine(ByRef txtBox As TextBox, ByVal scrollLine As Integer) As Integer
         Dim FirstLetter As Integer
-        ' Split on CR leaves each LF at the start of the next piece, so Len counts it and the + 1
-        ' counts the CR. For "ab" & vbCrLf & "cd" the pieces are "ab" and vbLf & "cd", and
-        ' scrollLine 0 gives 3.
-        Dim Line() As String = Split(txtBox.Text, vbCr)
+        ' Split on LF leaves a CR at the end of its piece, so Len counts it and the + 1 counts the
+        ' LF. For "ab" & vbCrLf & "cd" the pieces are "ab" & vbCr and "cd", and scrollLine 0 gives
+        ' 4; LF line ends alone give the same lines.
+        Dim Line() As String = Split(txtBox.Text, vbLf)
         Dim LastLine As Integer = UBound(Line)
         ' Clamp so a scroll value beyond this box's last line stays inside the text.
         If scrollLine > LastLine Then scrollLine = LastLine

@@ -242,7 +242,7 @@ Public Class frmPrint
                         Dim s As String = ""
                         If chkKind.Checked Then s = s & row.Kind & " "
                         If chkAlbum.Checked Then s = s & "album " & row.Album & " "
-                        If chkYear.Checked Then s = s & If(modMain.bLge, "vydáno ", "released ") & row.Released.ToString & " "
+                        If chkYear.Checked Then s = s & If(modMain.bLge, "vydáno ", "released ") & row("Released").ToString & " "
                         .DrawString(s, font12b, Brushes.Black, 50, 150 + y)
                         y = y + iyp
                     End If
