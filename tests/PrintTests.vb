@@ -1,4 +1,5 @@
 Imports Music_Encyclopedia
+Imports System.Text.RegularExpressions
 
 ''' <summary>
 ''' Every print job reaches the printer: the printer stand-in is CUPS with its cups-pdf printer,
@@ -28,10 +29,32 @@ Public Class PrintTests
         End Using
     End Function
 
+    ''' <summary>The printed pages, each with the version, the date and, when there are more,
+    ''' its number last.</summary>
+    Private Shared Function Paged(ByVal Text As String) As String()
+        Dim Pages As String() = Text.Split(CChar(vbFormFeed)).Where(Function(p) p.Trim <> "").ToArray
+        For n As Integer = 1 To Pages.Length
+            Assert.Contains("Version.1", Pages(n - 1))
+            Assert.Contains(Today.ToShortDateString, Pages(n - 1))
+            If Pages.Length > 1 Then Assert.EndsWith(" " & n, Pages(n - 1).TrimEnd)
+        Next
+        Return Pages
+    End Function
+
+    ''' <summary>Each of the rows is printed once.</summary>
+    Private Shared Sub Once(ByVal Text As String, ByVal Rows As IEnumerable(Of String))
+        For Each Row As String In Rows
+            Assert.True(Regex.Matches(Text, Row & "(\s|$)").Count = 1, Row & " is not printed once in:" & vbLf & Text)
+        Next
+    End Sub
+
+    Private Shared Function Numbered(ByVal Pattern As String, ByVal First As Integer, ByVal Last As Integer) As IEnumerable(Of String)
+        Return Enumerable.Range(First, Last - First + 1).Select(Function(n) String.Format(Pattern, n))
+    End Function
+
     Private Shared Function Opened() As frmMain
-        NewDatabase("Band")
-        Dim f = StartAndOpen("Band")
-        Return f
+        NewDatabaseOfMany("Band")
+        Return StartAndOpen("Band")
     End Function
 
     <Fact>
@@ -41,16 +64,32 @@ Public Class PrintTests
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpFindA
                        f.cmdFindA.PerformClick()
-                       Assert.Matches("CD-1\s+First\s+1999\s+LP", Printed(Sub() f.cmiList.PerformClick()))
+                       Dim List As String() = Paged(Printed(Sub() f.cmiList.PerformClick()))
+                       Assert.Equal(3, List.Length)
+                       Once(String.Join("", List), Numbered("CD-{0:00}\s+Album {0}\s+19{0:00}\s+EP\s+1\s+True", 2, 79).Concat({"CD-1\s+First\s+1999\s+LP\s+2\s+False", "CD-80\s+Album 80\s+EP\s+1\s+True"}))
                        Dim Items As String = Printed(Sub() f.cmiItems.PerformClick(),
                                                      Sub(Window) Window.BeginInvoke(New MethodInvoker(Sub()
                                                                                                           CType(Window, frmPrint).cmdAll.PerformClick()
                                                                                                           CType(Window, frmPrint).cmdPrint.PerformClick()
                                                                                                           Window.Close()
                                                                                                       End Sub)), Click("OK"))
-                       Assert.Contains("Disk number: CD-1", Items)
                        Assert.Matches("songs:\s+Opening - \(3:45\); Closing - \(4:15\);", Items)
                        Assert.Contains("Owner One - www.owner.example", Items)
+                       Once(Items, Numbered("Disk number: CD-{0:00}", 2, 80))
+                       Once(Items, Numbered("released 19{0:00}", 2, 79))
+                       Once(Items, Numbered("songs:\s+Song {0} - \(1:00\);", 2, 80))
+                       Once(Items, Numbered("owners:\s+Owner {0} - ;", 2, 80))
+                       ' From/To prints just those pages of the list.
+                       Dim Second As String() = Paged(Printed(Sub() f.cmiList.PerformClick(),
+                                                               Sub(Dialog)
+                                                                   Controls(Of RadioButton)(Dialog).Single(Function(r) r.Text = "Pa&ges").Checked = True
+                                                                   Dim FromTo = Controls(Of TextBox)(Dialog).Where(Function(b) b.Parent.Text = "Print range").ToList
+                                                                   FromTo(0).Text = "2"
+                                                                   FromTo(1).Text = "2"
+                                                                   Click("OK")(Dialog)
+                                                               End Sub))
+                       Assert.Single(Second)
+                       Assert.Equal(Numbered("CD-{0:00}", 38, 74), Regex.Matches(Second(0), "CD-\d+").Cast(Of Match).Select(Function(m) m.Value))
                    End Sub)
     End Sub
 
@@ -83,10 +122,10 @@ Public Class PrintTests
                        NewHome()
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpAlbum
-                       Dim Sheet As String = Printed(Sub() f.cmdPrintA.PerformClick())
+                       Dim Sheet As String = Paged(Printed(Sub() f.cmdPrintA.PerformClick())).Single
                        Assert.Contains("LP album First", Sheet)
-                       Assert.Matches("1\.\s+Opening", Sheet)
-                       Assert.Matches("2\.\s+Closing", Sheet)
+                       Assert.Matches("1\.\s+Opening\s+3:45", Sheet)
+                       Assert.Matches("2\.\s+Closing\s+4:15", Sheet)
                    End Sub)
     End Sub
 
@@ -96,10 +135,17 @@ Public Class PrintTests
                        NewHome()
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpFindL
+                       f.cboSerNumL.Text = ""
                        f.cmdFindL.PerformClick()
-                       Assert.Matches("Opening\s+English\s+Opening\s+1", Printed(Sub() f.cmdPrintL.PerformClick()))
+                       Dim List As String() = Paged(Printed(Sub() f.cmdPrintL.PerformClick()))
+                       Assert.Equal(2, List.Length)
+                       Once(String.Join("", List), Numbered("Ballad {0:00}\s+English\s+Ballad {0:00}\s+0", 2, 46).Concat({"Opening\s+English\s+Opening\s+1", "Opening\s+Czech\s+\S+\s+1"}))
+                       f.cboSongL.Text = "Opening"
+                       f.cmdFindL.PerformClick()
                        DoubleClickOn(f.dgLyric)
-                       Assert.Contains("Words of the opening", Printed(Sub() f.cmdPrintLyric.PerformClick()))
+                       Dim Lyric As String() = Paged(Printed(Sub() f.cmdPrintLyric.PerformClick()))
+                       Assert.Equal(2, Lyric.Length)
+                       Once(String.Join("", Lyric), Numbered("Verse {0}\s+Sloka {0}", 1, 80))
                    End Sub)
     End Sub
 
@@ -109,9 +155,10 @@ Public Class PrintTests
                        NewHome()
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpBand
-                       Dim Sheet As String = Printed(Sub() f.cmdPrintM.PerformClick())
-                       Assert.Contains("Member One", Sheet)
-                       Assert.Contains("guitar", Sheet)
+                       Dim Sheet As String() = Paged(Printed(Sub() f.cmdPrintM.PerformClick()))
+                       Assert.Equal(3, Sheet.Length)
+                       Once(String.Join("", Sheet), Numbered("Member {0:00}", 2, 12).Concat({"Member One"}))
+                       Assert.Contains("guitar", Sheet(0))
                    End Sub)
     End Sub
 
@@ -119,18 +166,13 @@ Public Class PrintTests
     Sub ALongArticleContinuesOnTheNextPage()
         OnUIThread(Sub()
                        NewHome()
-                       Using ds = ReadDatabase(NewDatabase("Band"))
-                           ds.Biography(0).Bio = String.Join(vbCrLf, Enumerable.Range(1, 80).Select(Function(n) "Line " & n))
-                           ds.WriteXml(Path.Combine(DataFolder, "Band.hes"))
-                       End Using
-                       Dim f = StartAndOpen("Band")
+                       Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpBio
-                       Dim Pages As String() = Printed(Sub() f.cmdPrintBio.PerformClick()).Split(CChar(vbFormFeed)).Where(Function(p) p.Trim <> "").ToArray
+                       Dim Pages As String() = Paged(Printed(Sub() f.cmdPrintBio.PerformClick()))
                        Assert.Equal(2, Pages.Length)
-                       Assert.Matches("Line 1\s", Pages(0))
                        Assert.DoesNotContain("Line 62", Pages(0))
-                       Assert.Matches("Line 62\s", Pages(1))
-                       Assert.Matches("Line 80\s", Pages(1))
+                       ' The last line, the author, also heads the article.
+                       Once(String.Join("", Pages), Numbered("Line {0}", 1, 89))
                    End Sub)
     End Sub
 

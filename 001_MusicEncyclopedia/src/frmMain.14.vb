@@ -302,14 +302,14 @@ Partial Public Class frmMain
         If PrintDocument.PrinterSettings.PrintRange = Printing.PrintRange.SomePages And pLine = "(SP)" Then 'find position
             For Each r As dsLoadA.AlbaRow In DsLoad.Alba
                 a += 25
-                If a = 925 Then 'scanned new page, no printing
-                    Pages += 1
-                    a = 0
-                End If
                 If Pages >= PrintDocument.PrinterSettings.FromPage Then
                     a = 0
                     pLine = r.SerNum
                     Exit For
+                End If
+                If a = 925 Then 'scanned new page, no printing
+                    Pages += 1
+                    a = 0
                 End If
             Next
         End If
@@ -333,14 +333,7 @@ Partial Public Class frmMain
             For Each r As dsLoadA.AlbaRow In DsLoad.Alba
                 If pLine = r.SerNum Or pLine = "(SP)" Then bSerNum = True
                 If bSerNum Then
-                    a += 25
-                    .DrawString(r.SerNum, Font10, Brushes.Black, 50, 150 + a)
-                    .DrawString(r.Album, Font10, Brushes.Black, 245, 150 + a)
-                    .DrawString(r("Released").ToString, Font10, Brushes.Black, 485, 150 + a)
-                    .DrawString(r.Kind, Font10, Brushes.Black, 565, 150 + a)
-                    .DrawString(r.Songs.ToString, Font10, Brushes.Black, 670, 150 + a)
-                    .DrawString(r.Tried.ToString, Font10, Brushes.Black, 730, 150 + a)
-                    'loading of cd is done
+                    'the page is full: the next page starts with this cd
                     If a = 925 Then
                         .DrawString(Pages, Font10BB, Brushes.Black, 750, 1100)
                         pLine = r.SerNum
@@ -350,6 +343,13 @@ Partial Public Class frmMain
                         e.HasMorePages = True
                         Exit Sub
                     End If
+                    a += 25
+                    .DrawString(r.SerNum, Font10, Brushes.Black, 50, 150 + a)
+                    .DrawString(r.Album, Font10, Brushes.Black, 245, 150 + a)
+                    .DrawString(r("Released").ToString, Font10, Brushes.Black, 485, 150 + a)
+                    .DrawString(r.Kind, Font10, Brushes.Black, 565, 150 + a)
+                    .DrawString(r.Songs.ToString, Font10, Brushes.Black, 670, 150 + a)
+                    .DrawString(r.Tried.ToString, Font10, Brushes.Black, 730, 150 + a)
                 End If
             Next
             a += 30 'Jump over the line

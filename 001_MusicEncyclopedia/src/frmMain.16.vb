@@ -324,22 +324,22 @@ moc:
         Dim font10Bold2 As New Font("Tahoma", 10, FontStyle.Bold)
         a = 0
         Pages += 1
-        ' Page rows are 25 units apart and a page ends when the offset reaches 925, so 37 rows fit
-        ' per page. When printing a page range, this pass only counts pages without drawing and
-        ' sets pLine to the ID2 of the first row on FromPage. "(SP)" in pLine means printing
+        ' Page rows are 25 units apart and a page is full when the offset reaches 925, so 37 rows
+        ' fit per page. When printing a page range, this pass only counts pages without drawing
+        ' and sets pLine to the ID2 of the first row on FromPage. "(SP)" in pLine means printing
         ' starts from the first row.
         If PrintDocument.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages And pLine = "(SP)" Then
             For Each rowT As dsLoadA.TextyRow In DsLoad.Texty.Rows
                 a += 25
-                If a = 925 Then
-                    Pages += 1
-                    a = 0
-
-                End If
                 If Pages >= PrintDocument.PrinterSettings.FromPage Then
                     a = 0
                     pLine = rowT.ID2.ToString
                     Exit For
+                End If
+                If a = 925 Then
+                    Pages += 1
+                    a = 0
+
                 End If
             Next rowT
         End If
@@ -362,11 +362,7 @@ moc:
                 ' resumes from that row on each later page.
                 If pLine = rowT.ID2.ToString Or pLine = "(SP)" Then Print = True
                 If Print Then
-                    a += 25
-                    .DrawString(rowT.Song, font10Reg, Brushes.Black, 50, 150 + a)
-                    .DrawString(rowT.Lingua, font10Reg, Brushes.Black, 300, 150 + a)
-                    .DrawString(rowT.Title, font10Reg, Brushes.Black, 400, 150 + a)
-                    .DrawString(rowT.Relation.ToString, font10Reg, Brushes.Black, 650, 150 + a)
+                    ' A full page ends before this row, which starts the next page.
                     If a = 925 Then
                         .DrawString(Pages, font10Bold2, Brushes.Black, 750, 1100)
                         pLine = rowT.ID2.ToString
@@ -380,6 +376,11 @@ moc:
                         e.HasMorePages = True
                         Exit Sub
                     End If
+                    a += 25
+                    .DrawString(rowT.Song, font10Reg, Brushes.Black, 50, 150 + a)
+                    .DrawString(rowT.Lingua, font10Reg, Brushes.Black, 300, 150 + a)
+                    .DrawString(rowT.Title, font10Reg, Brushes.Black, 400, 150 + a)
+                    .DrawString(rowT.Relation.ToString, font10Reg, Brushes.Black, 650, 150 + a)
                 End If
             Next rowT
             a += 30

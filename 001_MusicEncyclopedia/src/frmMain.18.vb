@@ -192,6 +192,8 @@ Partial Public Class frmMain
         Pages = 0
         pLine = "(SP)"
         pd.Document = PrintDocument
+        ' From/To reaches the page-range code of the PrintPage methods.
+        pd.AllowSomePages = True
         If pd.ShowDialog(Me) = DialogResult.OK Then
             Try
                 PrintDocument.Print()
