@@ -148,6 +148,14 @@ Module Harness
         Raise(Box, "OnValidated", EventArgs.Empty)
     End Sub
 
+    ''' <summary>A left click on the first cell of a grid's row, as the mouse gives it.</summary>
+    Sub ClickOnRow(ByVal Grid As DataGrid, ByVal Row As Integer)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 0)
+        Dim Click As New MouseEventArgs(MouseButtons.Left, 1, Cell.X + 2, Cell.Y + 2, 0)
+        Raise(Grid, "OnMouseDown", Click)
+        Raise(Grid, "OnMouseUp", Click)
+    End Sub
+
     ''' <summary>A double-click with the left button on a grid.</summary>
     Sub DoubleClickOn(ByVal Grid As DataGrid)
         Raise(Grid, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))

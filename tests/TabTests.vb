@@ -92,6 +92,10 @@ Public Class TabTests
                        Assert.Equal({"CD-2"}, Find(f.cboOwner, "Owner Two"))
                        f.cmdYear.PerformClick()
                        Assert.Equal({"CD-2"}, Find(f.cboYear, "2000"))
+                       Assert.Empty(Find(f.cboKind, "none"))
+                       ' The grid, refilled by each Find, follows the click that picks the album.
+                       Assert.Equal({"CD-1", "CD-2"}, Find(f.cboKind, ""))
+                       ClickOnRow(f.dgAlbum, 1)
                        DoubleClickOn(f.dgAlbum)
                        Assert.Same(f.tbpAlbum, f.TabControl.SelectedTab)
                        Assert.Equal("Second", f.txtAlbum.Text)
@@ -174,6 +178,7 @@ Public Class TabTests
         OnUIThread(Sub()
                        NewHome()
                        Dim f = Opened()
+                       f.DsEncyklopedie.Texty.AddTextyRow("English", "Finale", "Encore", "Encore")
                        f.TabControl.SelectedTab = f.tbpFindL
                        Dim Find = Function(Box As Control, Key As String) As String()
                                       Box.Text = Key
@@ -186,6 +191,13 @@ Public Class TabTests
                        Assert.Equal({"English", "Czech"}, Find(f.cboSongL, "Opening"))
                        Assert.Equal({"Czech"}, Find(f.cboLinguaL, "Czech"))
                        Assert.Equal({"English"}, Find(f.txtPartL, "words"))
+                       Assert.Equal(3, Find(f.txtPartL, "").Length)
+                       Assert.Equal("Encore", Rows(f.dgLyric, "Song")(2))
+                       ' The grid, refilled by each Find, follows the click that picks the lyric.
+                       ClickOnRow(f.dgLyric, 2)
+                       DoubleClickOn(f.dgLyric)
+                       Assert.Equal("Finale", f.txtLyric1.Text)
+                       ClickOnRow(f.dgLyric, 0)
                        DoubleClickOn(f.dgLyric)
                        Assert.Same(f.tbpLyric, f.TabControl.SelectedTab)
                        Assert.Equal({"English", "Words of the opening", "Czech", "Slova otevření"}, {f.cboLingua1.Text, f.txtLyric1.Text, f.cboLingua2.Text, f.txtLyric2.Text})
@@ -251,11 +263,23 @@ Public Class TabTests
                        Typed(f.txtMember, "Member Two")
                        Raise(f.txtMember, "OnValidating", New ComponentModel.CancelEventArgs)
                        Assert.Equal("", f.EPD.GetError(f.txtMember))
+                       ' The birth date is typed as the user's culture writes dates.
+                       Typed(f.txtBirth, New Date(1980, 5, 6).ToShortDateString)
                        Answering(Sub() Raise(f.picBand, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)), Type(PictureFile(), "Open"))
                        Dim Two = f.DsEncyklopedie.Members.Cast(Of dsAlbum.MembersRow).Single(Function(r) r.Member = "Member Two")
                        Assert.False(Two.IsportraitNull)
+                       Assert.Equal(New Date(1980, 5, 6), Two.Birth)
                        f.cmdDeleteM.PerformClick()
                        Assert.Equal({"Member One"}, f.DsEncyklopedie.Members.Cast(Of dsAlbum.MembersRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) r.Member))
+                       ' Members added to an empty list show in it, and a click shows the clicked one.
+                       f.cmdDeleteM.PerformClick()
+                       For Each Name As String In {"Member Three", "Member Four"}
+                           f.cmdAddM.PerformClick()
+                           Typed(f.txtMember, Name)
+                       Next
+                       Assert.Equal({"Member Three", "Member Four"}, Rows(f.dgMembers, "Member"))
+                       ClickOnRow(f.dgMembers, 0)
+                       Assert.Equal("Member Three", f.txtMember.Text)
                    End Sub)
     End Sub
 

@@ -208,6 +208,8 @@ Partial Public Class frmMain
         dvAlba = New DataView(DsEncyklopedie.Alba)
         dvAlba.RowFilter = sFilterA
 
+        ' The grid lets go of the table while it is refilled; FindFinished binds it again.
+        dgAlbum.DataSource = Nothing
         DsLoad.Alba.Clear()
 
         For i = 0 To dvAlba.Count - 1

@@ -257,7 +257,9 @@ moc:
 
         'filtra na celou skladbu
         viewSongs.RowFilter = Filter
-        ' Results are rebuilt from scratch on every search.
+        ' Results are rebuilt from scratch on every search, with the grid let go of the table
+        ' until FindFinishedL binds it again.
+        dgLyric.DataSource = Nothing
         DsLoad.Texty.Clear()
 
         Dim Row1L As DataRowView

@@ -465,9 +465,10 @@ Partial Public Class frmMain
 
     Private Sub txtBirth_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBirth.Validated
         If IsDate(txtBirth.Text) Then
-            ' Only text that parses as a date is written back; anything else leaves the stored
-            ' Birth unchanged.
-            getCurrentRow(DsEncyklopedie.Members).Item("Birth") = txtBirth.Text
+            ' Only text that parses as a date is written back, as the date IsDate read in the
+            ' user's culture (the dataset's own cs-CZ would misread it); anything else leaves the
+            ' stored Birth unchanged.
+            getCurrentRow(DsEncyklopedie.Members).Item("Birth") = CDate(txtBirth.Text)
         End If
     End Sub
 
@@ -484,7 +485,11 @@ Partial Public Class frmMain
         R.Item("Instrument1") = ""
         R.Item("Instrument2") = ""
         R.Item("Details") = ""
+        ' The grid lets go of the table while the row is added, as the Find grids do while they are
+        ' refilled: the first row of an empty list becoming current under it would leave it stuck.
+        dgMembers.DataSource = Nothing
         DsEncyklopedie.Members.Rows.Add(R)
+        dgMembers.DataSource = DsEncyklopedie.Members
         BindingContext(DsEncyklopedie.Members).Position = BindingContext(DsEncyklopedie.Members).Count
         onControls(True)
         txtMember.Focus()
