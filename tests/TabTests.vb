@@ -13,6 +13,15 @@ Public Class TabTests
         Return CType(Grid.DataSource, DataTable).Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) r(Column).ToString).ToArray
     End Function
 
+    ''' <summary>Types the key into the box, clicks Find and empties the box again; gives the
+    ''' column of the rows the grid then shows.</summary>
+    Private Shared Function Found(ByVal Box As Control, ByVal Key As String, ByVal Find As Button, ByVal Grid As DataGrid, ByVal Column As String) As String()
+        Box.Text = Key
+        Find.PerformClick()
+        Box.Text = ""
+        Return Rows(Grid, Column)
+    End Function
+
     <Fact>
     Sub AdminSavesTheSettingsAndRefusesAnEmptyArtist()
         OnUIThread(Sub()
@@ -80,12 +89,7 @@ Public Class TabTests
                        NewHome()
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpFindA
-                       Dim Find = Function(Box As ComboBox, Key As String) As String()
-                                      Box.Text = Key
-                                      f.cmdFindA.PerformClick()
-                                      Box.Text = ""
-                                      Return Rows(f.dgAlbum, "SerNum")
-                                  End Function
+                       Dim Find = Function(Box As Control, Key As String) Found(Box, Key, f.cmdFindA, f.dgAlbum, "SerNum")
                        Assert.Equal({"CD-2"}, Find(f.cboAlbum, "Second"))
                        Assert.Equal({"CD-1"}, Find(f.cboKind, "LP"))
                        Assert.Equal({"CD-2"}, Find(f.cboSong, "New Song"))
@@ -180,12 +184,7 @@ Public Class TabTests
                        Dim f = Opened()
                        f.DsEncyklopedie.Texty.AddTextyRow("English", "Finale", "Encore", "Encore")
                        f.TabControl.SelectedTab = f.tbpFindL
-                       Dim Find = Function(Box As Control, Key As String) As String()
-                                      Box.Text = Key
-                                      f.cmdFindL.PerformClick()
-                                      Box.Text = ""
-                                      Return Rows(f.dgLyric, "Lingua")
-                                  End Function
+                       Dim Find = Function(Box As Control, Key As String) Found(Box, Key, f.cmdFindL, f.dgLyric, "Lingua")
                        Assert.Equal({"English", "Czech"}, Find(f.cboSerNumL, "CD-1"))
                        Assert.Empty(Find(f.cboSerNumL, "CD-2"))
                        Assert.Equal({"English", "Czech"}, Find(f.cboSongL, "Opening"))
