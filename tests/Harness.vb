@@ -162,10 +162,10 @@ Module Harness
         Raise(Grid, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>A small picture file for the picture dialogs.</summary>
+    ''' <summary>A small black picture file for the picture dialogs.</summary>
     Function PictureFile() As String
         Dim File As String = Path.Combine(Home, "picture.png")
-        Using Picture As New Drawing.Bitmap(120, 120)
+        Using Picture As New Drawing.Bitmap(120, 120, Drawing.Imaging.PixelFormat.Format24bppRgb)
             Picture.Save(File, Drawing.Imaging.ImageFormat.Png)
         End Using
         Return File

@@ -19,7 +19,6 @@ Public Class PrintTests
     Private Shared Function Printed(ByVal Job As Action, ByVal ParamArray Steps() As Action(Of Form)) As String
         Dim Before As New HashSet(Of String)(If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder), {}))
         Answering(Job, If(Steps.Length = 0, {Click("OK")}, Steps))
-        Dim Made As String = Nothing
         WaitFor(Function()
                     Made = If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder).FirstOrDefault(Function(p) Not Before.Contains(p)), Nothing)
                     Return Made IsNot Nothing AndAlso New FileInfo(Made).Length > 0 AndAlso File.ReadAllText(Made).TrimEnd.EndsWith("%%EOF")
@@ -27,6 +26,17 @@ Public Class PrintTests
         Using Reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Made & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Return Reader.StandardOutput.ReadToEnd
         End Using
+    End Function
+
+    ''' <summary>The PDF that Printed found last.</summary>
+    Private Shared Made As String
+
+    ''' <summary>The first page of the PDF printed last, one pixel to a hundredth of an inch, the
+    ''' unit in which the program draws.</summary>
+    Private Shared Function FirstPage() As Drawing.Bitmap
+        Dim Png As String = Path.Combine(Home, "page")
+        Process.Start(New ProcessStartInfo("pdftoppm", "-r 100 -singlefile -png """ & Made & """ """ & Png & """") With {.UseShellExecute = False}).WaitForExit()
+        Return New Drawing.Bitmap(Png & ".png")
     End Function
 
     ''' <summary>The printed pages, each with the version, the date and, when there are more,
@@ -117,15 +127,29 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Sub PrintsAnAlbumWithItsSongs()
+    Sub PrintsAnAlbumWithItsSongsRulesAndCover()
         OnUIThread(Sub()
                        NewHome()
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpAlbum
+                       Answering(Sub() ClickOn(f.txtPic), Type(PictureFile(), "Open"))
                        Dim Sheet As String = Paged(Printed(Sub() f.cmdPrintA.PerformClick())).Single
                        Assert.Contains("LP album First", Sheet)
                        Assert.Matches("1\.\s+Opening\s+3:45", Sheet)
                        Assert.Matches("2\.\s+Closing\s+4:15", Sheet)
+                       ' The rules above and below the songs and the cover lie where the sheet puts them.
+                       Using Page = FirstPage()
+                           Dim Dark = Function(X As Integer, Y As Integer) Page.GetPixel(X, Y).GetBrightness < 0.5
+                           Assert.Equal({True, True, True, False}, {Dark(650, 348), Dark(650, 399), Dark(690, 250), Dark(650, 300)})
+                       End Using
+                       ' An album without a year prints its sheet without it.
+                       f.TabControl.SelectedTab = f.tbpFindA
+                       f.cboAlbum.Text = "Album 80"
+                       f.cmdFindA.PerformClick()
+                       DoubleClickOn(f.dgAlbum)
+                       Dim Yearless As String = Paged(Printed(Sub() f.cmdPrintA.PerformClick())).Single
+                       Assert.Contains("EP album Album 80", Yearless)
+                       Assert.DoesNotContain("released", Yearless)
                    End Sub)
     End Sub
 

@@ -27,8 +27,8 @@ Partial Public Class frmMain
 
         g.DrawString(cboKindA.Text & " album " & txtAlbum.Text, h11, Brushes.Black, 50 + xx, 150)
         Dim s As String = ""
-        ' txtYear must hold a number for CInt. A year of 0 is left off the sheet.
-        If CInt(txtYear.Text) <> 0 Then s &= If(bLge, "vydáno ", "released ") & txtYear.Text
+        ' A year of 0, or none (an album of an older database), is left off the sheet.
+        If Val(txtYear.Text) <> 0 Then s &= If(bLge, "vydáno ", "released ") & txtYear.Text
         If cboGenreA.Text <> "" Then s &= If(bLge, ", žánr je ", ", genre is ") & cboGenreA.Text
         ' The disc number is printed only when no genre is given.
         If cboGenreA.Text = "" Then s &= If(bLge, ", číslo disku je ", ", disc number is ") & txtSerNum.Text
