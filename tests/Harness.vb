@@ -148,10 +148,11 @@ Module Harness
         Raise(Box, "OnValidated", EventArgs.Empty)
     End Sub
 
-    ''' <summary>A left click on the first cell of a grid's row, as the mouse gives it.</summary>
-    Sub ClickOnRow(ByVal Grid As DataGrid, ByVal Row As Integer)
+    ''' <summary>A left click on the first cell of a grid's row, or on the row's header left of
+    ''' it, as the mouse gives it.</summary>
+    Sub ClickOnRow(ByVal Grid As DataGrid, ByVal Row As Integer, Optional ByVal OnHeader As Boolean = False)
         Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 0)
-        Dim Click As New MouseEventArgs(MouseButtons.Left, 1, Cell.X + 2, Cell.Y + 2, 0)
+        Dim Click As New MouseEventArgs(MouseButtons.Left, 1, Cell.X + If(OnHeader, -5, 2), Cell.Y + 2, 0)
         Raise(Grid, "OnMouseDown", Click)
         Raise(Grid, "OnMouseUp", Click)
     End Sub

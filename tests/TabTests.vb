@@ -91,12 +91,18 @@ Public Class TabTests
                        f.TabControl.SelectedTab = f.tbpFindA
                        Dim Find = Function(Box As Control, Key As String) Found(Box, Key, f.cmdFindA, f.dgAlbum, "SerNum")
                        Assert.Equal({"CD-2"}, Find(f.cboAlbum, "Second"))
-                       Assert.Equal({"CD-1"}, Find(f.cboKind, "LP"))
                        Assert.Equal({"CD-2"}, Find(f.cboSong, "New Song"))
                        Assert.Equal({"CD-2"}, Find(f.cboOwner, "Owner Two"))
                        f.cmdYear.PerformClick()
                        Assert.Equal({"CD-2"}, Find(f.cboYear, "2000"))
                        Assert.Empty(Find(f.cboKind, "none"))
+                       ' A click into the empty result does no harm, nor does a click after a Find
+                       ' that no longer has the row picked by a click on its header.
+                       f.dgAlbum.Select()
+                       Assert.Equal({"CD-1", "CD-2"}, Find(f.cboKind, ""))
+                       ClickOnRow(f.dgAlbum, 1, OnHeader:=True)
+                       Assert.Equal({"CD-1"}, Find(f.cboKind, "LP"))
+                       ClickOnRow(f.dgAlbum, 0)
                        ' The grid, refilled by each Find, follows the click that picks the album.
                        Assert.Equal({"CD-1", "CD-2"}, Find(f.cboKind, ""))
                        ClickOnRow(f.dgAlbum, 1)
@@ -187,8 +193,13 @@ Public Class TabTests
                        Dim Find = Function(Box As Control, Key As String) Found(Box, Key, f.cmdFindL, f.dgLyric, "Lingua")
                        Assert.Equal({"English", "Czech"}, Find(f.cboSerNumL, "CD-1"))
                        Assert.Empty(Find(f.cboSerNumL, "CD-2"))
+                       ' A click into the empty result does no harm, nor does a click after a Find
+                       ' that no longer has the row picked by a click on its header.
+                       f.dgLyric.Select()
                        Assert.Equal({"English", "Czech"}, Find(f.cboSongL, "Opening"))
+                       ClickOnRow(f.dgLyric, 1, OnHeader:=True)
                        Assert.Equal({"Czech"}, Find(f.cboLinguaL, "Czech"))
+                       ClickOnRow(f.dgLyric, 0)
                        Assert.Equal({"English"}, Find(f.txtPartL, "words"))
                        Assert.Equal(3, Find(f.txtPartL, "").Length)
                        Assert.Equal("Encore", Rows(f.dgLyric, "Song")(2))
@@ -279,6 +290,15 @@ Public Class TabTests
                        Assert.Equal({"Member Three", "Member Four"}, Rows(f.dgMembers, "Member"))
                        ClickOnRow(f.dgMembers, 0)
                        Assert.Equal("Member Three", f.txtMember.Text)
+                       ' The list follows clicks also after the database is closed and opened again.
+                       f.TabControl.SelectedTab = f.tbpDatabase
+                       f.cmdOpen.PerformClick()
+                       OpenDatabase(f, "Band")
+                       f.TabControl.SelectedTab = f.tbpBand
+                       For Each Row As Integer In {0, 1}
+                           ClickOnRow(f.dgMembers, Row)
+                           Assert.Equal({"Member Three", "Member Four"}(Row), f.txtMember.Text)
+                       Next
                    End Sub)
     End Sub
 

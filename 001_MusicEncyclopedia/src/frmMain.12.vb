@@ -358,6 +358,14 @@ Partial Public Class frmMain
         ' The work runs on the UI thread, so DoEvents lets the status text and the bar repaint
         ' between stages.
         Application.DoEvents()                                                                              'delivery message
+        dgSongs.DataSource = Nothing
+        dgLyric.DataSource = Nothing
+        ' The grids are unbound before the file is read and decryption rewrites the rows, so they
+        ' do not react to each change while loading.
+        dgAlbum.DataSource = Nothing                                                                        'clear data from DataGrid - wait for release Dataset
+        dgOwners.DataSource = Nothing
+        dgBio.DataSource = Nothing
+        dgMembers.DataSource = Nothing
         DsEncyklopedie.ReadXml(OD.FullName)                                                                 'open database
         ' Loaded albums are marked unchanged, so CloseDatabase can tell a new unsaved album by its
         ' Added state. Only Alba is treated this way.
@@ -378,14 +386,6 @@ Partial Public Class frmMain
             picOpen.Visible = True
         End If
         Application.DoEvents()                                                                              'delivery message
-        dgSongs.DataSource = Nothing
-        dgLyric.DataSource = Nothing
-        ' The grids are unbound before decryption rewrites the rows, so they do not react to each
-        ' change while loading.
-        dgAlbum.DataSource = Nothing                                                                        'clear data from DataGrid - wait for release Dataset
-        dgOwners.DataSource = Nothing
-        dgBio.DataSource = Nothing
-        dgMembers.DataSource = Nothing
 
         ' Loading stays True until the end of this method, so lyric handlers can ignore the combo
         ' and grid changes made by the loaders.

@@ -208,9 +208,10 @@ Partial Public Class frmMain
         dvAlba = New DataView(DsEncyklopedie.Alba)
         dvAlba.RowFilter = sFilterA
 
-        ' The grid lets go of the table while it is refilled; FindFinished binds it again.
-        dgAlbum.DataSource = Nothing
+        ' The table is cleared while the grid still shows it, so the grid drops its selected rows;
+        ' the grid then lets go of the table while it is refilled, and FindFinished binds it again.
         DsLoad.Alba.Clear()
+        dgAlbum.DataSource = Nothing
 
         For i = 0 To dvAlba.Count - 1
             With dvAlba(i)
@@ -262,6 +263,8 @@ Partial Public Class frmMain
     End Function
 
     Private Sub FindFinished()
+        ' The grid is read-only, so it offers no new row, also when nothing is found.
+        DsLoad.Alba.DefaultView.AllowNew = False
         dgAlbum.DataSource = DsLoad.Alba
         dgAlbum.CaptionText = "     " & DsLoad.Alba.Count & If(bLge, " alb nalezeno podle klíče=", " albums found with key=") _
             & cboAlbum.Text & ";" _

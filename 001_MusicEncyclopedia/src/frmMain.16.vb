@@ -257,10 +257,11 @@ moc:
 
         'filtra na celou skladbu
         viewSongs.RowFilter = Filter
-        ' Results are rebuilt from scratch on every search, with the grid let go of the table
+        ' Results are rebuilt from scratch on every search: the table is cleared while the grid
+        ' still shows it, so the grid drops its selected rows, and the grid lets go of the table
         ' until FindFinishedL binds it again.
-        dgLyric.DataSource = Nothing
         DsLoad.Texty.Clear()
+        dgLyric.DataSource = Nothing
 
         Dim Row1L As DataRowView
         For va As Integer = 0 To viewSongs.Count - 1
@@ -304,6 +305,8 @@ moc:
 
     End Sub
     Private Sub FindFinishedL(Optional ByVal bDiscNumber As Boolean = False)
+        ' The grid is read-only, so it offers no new row, also when nothing is found.
+        DsLoad.Texty.DefaultView.AllowNew = False
         dgLyric.DataSource = DsLoad.Texty
         ' The album serial appears in the caption only after a search run by the Find button.
         dgLyric.CaptionText = "     " & DsLoad.Texty.Count & If(bLge, " textů nalezeno podle klíče=", " lyrics found with key=") & _
