@@ -53,6 +53,9 @@ Public Class InstallerTests
         Assert.False(Registry.DeleteRegKey(CurrentUser, Key))
         Assert.Equal({Nothing}, Registry.QueryRegNames(CurrentUser, Key))
         Assert.Equal({Nothing}, Registry.QueryRegKeys(CurrentUser, Key))
+        ' A key that the registry refuses to make is not reported as made, by the program's own
+        ' copy of the helpers either.
+        Assert.False(Music_Encyclopedia.clsNGSRegistry.CreateRegKey(CurrentUser, New String("x"c, 300)))
         ' CreateValue makes the missing key; a missing value of an existing key gives the default.
         Assert.True(Registry.CreateValue(CurrentUser, Key & "\Inner", "Path", "C:\App\Enc.exe"))
         Assert.Equal("default", Registry.QueryRegValue(CurrentUser, Key & "\Inner", "Other", "default"))

@@ -34,6 +34,7 @@ Public Class OldDatabaseTests
             Run("INSERT INTO Owners VALUES ('Owner', 'owner@band.example', 'CD-1')", {})
             Run("INSERT INTO Members VALUES ('Member', 1, @p0, 'Town', 'single', 'bass', '', '', NULL)", {New Date(1970, 1, 1)})
             Run("INSERT INTO Biography VALUES ('Start', 'It began.', 'Writer')", {})
+            Run("INSERT INTO Biography VALUES ('Notes', 'Unsigned.', NULL)", {})
             Run("INSERT INTO Barvy VALUES ('Dark', " & String.Join(", ", Enumerable.Repeat("0", 14)) & ")", {})
         End Using
     End Sub
@@ -70,8 +71,9 @@ Public Class OldDatabaseTests
         Dim Converted = ReadDatabase(Path.Combine(DataFolder, "Old Band.hes"))
         Assert.Equal(7, Converted.Main(0).stavba)
         Assert.Equal(413, Converted.Main(0).verze)
-        Assert.Equal({2, 2, 1, 1, 1, 1, 1}, {Converted.Alba.Count, Converted.Skladby.Count, Converted.Texty.Count, Converted.Owners.Count, Converted.Members.Count, Converted.Biography.Count, Converted.Barvy.Count})
+        Assert.Equal({2, 2, 1, 1, 1, 2, 1}, {Converted.Alba.Count, Converted.Skladby.Count, Converted.Texty.Count, Converted.Owners.Count, Converted.Members.Count, Converted.Biography.Count, Converted.Barvy.Count})
         Assert.Equal("It began." & vbCrLf & vbCrLf & "Writer", Converted.Biography(0).Bio)
+        Assert.Equal("Unsigned." & vbCrLf & vbCrLf, Converted.Biography(1).Bio)
     End Sub
 
 End Class

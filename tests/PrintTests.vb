@@ -104,25 +104,35 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Sub ItemsAreNotPrintedWithNoFieldMarked()
+    Sub ItemsArePrintedWithTheMarkedFieldsOnly()
         OnUIThread(Sub()
                        NewHome()
                        Dim f = Opened()
                        f.TabControl.SelectedTab = f.tbpFindA
                        f.cmdFindA.PerformClick()
+                       ' CD-80 has more songs than a page holds: it is printed on a page of its own.
+                       For n As Integer = 2 To 600
+                           f.DsEncyklopedie.Skladby.AddSkladbyRow("", "1:00", n, f.DsEncyklopedie.Alba.FindBySerNum("CD-80"), "Extra " & n, "")
+                       Next
                        Dim Before As Integer = If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder).Length, 0)
                        Dim Said As New List(Of String)
-                       Answering(Sub() f.cmiItems.PerformClick(),
-                                 Sub(Window) Window.BeginInvoke(New MethodInvoker(Sub()
-                                                                                      ' All marked, then none.
-                                                                                      CType(Window, frmPrint).cmdAll.PerformClick()
-                                                                                      CType(Window, frmPrint).cmdAll.PerformClick()
-                                                                                      CType(Window, frmPrint).cmdPrint.PerformClick()
-                                                                                      Window.Close()
-                                                                                  End Sub)), Read(Said, "OK"))
+                       Dim Items As String = Printed(Sub() f.cmiItems.PerformClick(),
+                                                     Sub(Window) Window.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                          ' All marked, then none, then the genre and the songs.
+                                                                                                          Dim Choice = CType(Window, frmPrint)
+                                                                                                          Choice.cmdAll.PerformClick()
+                                                                                                          Choice.cmdAll.PerformClick()
+                                                                                                          Choice.cmdPrint.PerformClick()
+                                                                                                          Choice.chkGenre.Checked = True
+                                                                                                          Choice.chkSongs.Checked = True
+                                                                                                          Choice.cmdPrint.PerformClick()
+                                                                                                          Window.Close()
+                                                                                                      End Sub)), Read(Said, "OK"), Click("OK"))
                        Assert.StartsWith("Print items of album", Said(0))
-                       Threading.Thread.Sleep(2000)
-                       Assert.Equal(Before, If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder).Length, 0))
+                       Assert.Equal(Before + 1, Directory.GetFiles(PdfFolder).Length)
+                       Assert.Equal(80, Regex.Matches(Items, "Genre:").Count)
+                       Assert.DoesNotContain("Disk number", Items)
+                       Assert.Matches("songs:\s+Song 80 ; Extra 2 ;", Items)
                    End Sub)
     End Sub
 

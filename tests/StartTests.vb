@@ -16,6 +16,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub ADatabaseWhoseDateCannotBeReadIsReported()
+        OnUIThread(Sub()
+                       NewHome()
+                       File.WriteAllText(Path.Combine(DataFolder, "Undated.hes"), "<dsAlbum><Main><zalozeno>someday</zalozeno></Main></dsAlbum>")
+                       ' The search stops at it with a message to click away.
+                       Dim f As frmMain = Nothing
+                       Answering(Sub() f = StartProgram(), Click("OK"))
+                       Assert.Equal(0, f.lvwDatabase.Items.Count)
+                   End Sub)
+    End Sub
+
+    <Fact>
     Sub ListsTheDatabasesOfTheDataFolderInTheSavedLanguage()
         OnUIThread(Sub()
                        NewHome("Czech")

@@ -96,9 +96,10 @@ Public Class TabTests
                        f.cmdYear.PerformClick()
                        Assert.Equal({"CD-2"}, Find(f.cboYear, "2000"))
                        Assert.Empty(Find(f.cboKind, "none"))
-                       ' A click into the empty result does no harm, nor does a click after a Find
-                       ' that no longer has the row picked by a click on its header.
+                       ' A click or a right click into the empty result does no harm, nor does a click
+                       ' after a Find that no longer has the row picked by a click on its header.
                        f.dgAlbum.Select()
+                       Raise(f.dgAlbum, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 50, 50, 0))
                        Assert.Equal({"CD-1", "CD-2"}, Find(f.cboKind, ""))
                        ClickOnRow(f.dgAlbum, 1, OnHeader:=True)
                        Assert.Equal({"CD-1"}, Find(f.cboKind, "LP"))
@@ -193,9 +194,10 @@ Public Class TabTests
                        Dim Find = Function(Box As Control, Key As String) Found(Box, Key, f.cmdFindL, f.dgLyric, "Lingua")
                        Assert.Equal({"English", "Czech"}, Find(f.cboSerNumL, "CD-1"))
                        Assert.Empty(Find(f.cboSerNumL, "CD-2"))
-                       ' A click into the empty result does no harm, nor does a click after a Find
-                       ' that no longer has the row picked by a click on its header.
+                       ' A click or a right click into the empty result does no harm, nor does a click
+                       ' after a Find that no longer has the row picked by a click on its header.
                        f.dgLyric.Select()
+                       Raise(f.dgLyric, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 50, 50, 0))
                        Assert.Equal({"English", "Czech"}, Find(f.cboSongL, "Opening"))
                        ClickOnRow(f.dgLyric, 1, OnHeader:=True)
                        Assert.Equal({"Czech"}, Find(f.cboLinguaL, "Czech"))
@@ -227,6 +229,7 @@ Public Class TabTests
                        Answering(Sub() f.cmdRelation.PerformClick(), Type("Opening", "OK"), Type("Overture", "OK"))
                        Dim Lyrics = Function() f.DsEncyklopedie.Texty.Cast(Of dsAlbum.TextyRow).Where(Function(r) r.RowState <> DataRowState.Deleted).Select(Function(r) r.Song & ":" & r.Lingua).OrderBy(Function(s) s).ToArray
                        Assert.Equal({"Overture:Czech", "Overture:English", "Overture:German"}, Lyrics())
+                       Assert.Equal({"Overture"}, f.cboSongL.Items.Cast(Of String))
                        Answering(Sub() f.cmdRemoveLyric.PerformClick(), Click("Yes"))
                        Assert.Equal({"Overture:Czech", "Overture:English"}, Lyrics())
                        Answering(Sub() f.cmdFindLyric.PerformClick(), Type("opening", "OK"))

@@ -36,6 +36,7 @@ Module clsNGSRegistry
         Try
             MRK = MRK.OpenSubKey(strKey, False)
         Catch
+            MRK = Nothing
         End Try
         If MRK Is Nothing Then
             DoesRegKeyExist = False
@@ -56,6 +57,7 @@ Module clsNGSRegistry
         Try
             Reg = Reg.CreateSubKey(strKey)
         Catch
+            Reg = Nothing
         End Try
 
         If Reg Is Nothing Then
@@ -104,7 +106,11 @@ Module clsNGSRegistry
     Public Function DeleteRegKey(ByVal lngrootkey As Integer, ByVal strKey As String, Optional ByVal bRecursive As Boolean = False) As Boolean
         If Not DoesRegKeyExist(lngrootkey, strKey) Then Return False
         Dim rk As RegistryKey = GetRegKey(lngrootkey)
-        If rk.OpenSubKey(strKey).SubKeyCount > 0 Then
+        ' The key opened to count its subkeys is closed before it is deleted.
+        Dim sk As RegistryKey = rk.OpenSubKey(strKey)
+        Dim iSubKeys As Integer = sk.SubKeyCount
+        sk.Close()
+        If iSubKeys > 0 Then
             rk.DeleteSubKeyTree(strKey)
         Else
             rk.DeleteSubKey(strKey)
@@ -161,6 +167,7 @@ Module clsNGSRegistry
             rk = rk.OpenSubKey(strKey)
             If rk Is Nothing Then Return sAry
             QueryRegNames = rk.GetValueNames
+            rk.Close()
         Catch
             QueryRegNames = sAry
         End Try
@@ -175,6 +182,7 @@ Module clsNGSRegistry
             rk = rk.OpenSubKey(strKey)
             If rk Is Nothing Then Return sAry
             QueryRegKeys = rk.GetSubKeyNames
+            rk.Close()
         Catch
             QueryRegKeys = sAry
         End Try
@@ -192,7 +200,7 @@ Module clsNGSRegistry
             If rk Is Nothing Then Exit Function
             For Each sName In rk.GetValueNames
                 Dim sVal As String = ""
-                If LCase(CStr(rk.GetValue(sName, sVal))).Contains(LCase(strVal)) Then
+                If LCase(rk.GetValue(sName, sVal).ToString).Contains(LCase(strVal)) Then
                     FindRegValue = sName
                     Exit For
                 End If

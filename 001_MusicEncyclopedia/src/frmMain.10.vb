@@ -143,7 +143,7 @@ Partial Public Class frmMain
             DR("Title") = DR1("Title")
             ' The new format has no Author column, so the author is appended to the text after two
             ' line breaks.
-            DR("Bio") = CStr(DR1("Bio")) & NR & NR & CStr(DR1("Author"))
+            DR("Bio") = DR1("Bio").ToString & NR & NR & DR1("Author").ToString
             dsNew.Biography.Rows.Add(DR) : Progress("+", 1)
         Next : Inform(If(bLge, "celkem článků: ", "total articles: ") & dsNew.Biography.Rows.Count, 2)
         D.Dispose() : Q.Dispose() : DS.Dispose()
@@ -308,9 +308,11 @@ Partial Public Class frmMain
 
         Inform((If(bLge, "Velikost databáze: ", "Size of database: ")) & Int(FileLen(file) / 1000 + 0.5) & "kB.", 2)
         Inform((If(bLge, "Vytvořena do: ", "Created to: ")) & file, 1) : showDatabase(New FileInfo(file))
-        ' Selecting the last item raises SelectedIndexChanged, which fills SD and sets the
-        ' buttons.
-        lvwDatabase.Items(lvwDatabase.Items.Count - 1).Selected = True
+        ' Selecting the new item, wherever a sorted list put it, raises SelectedIndexChanged, which
+        ' fills SD and sets the buttons.
+        For Each Item As ListViewItem In lvwDatabase.Items
+            If Item.Tag.ToString = New FileInfo(file).FullName Then Item.Selected = True
+        Next
 
     End Sub
 
@@ -352,7 +354,7 @@ Partial Public Class frmMain
             Case "open"
                 ' While a database is open, only this button is active, labelled Close. Delete and
                 ' Copy stay disabled.
-                cmdOpen.Text = If(bLge, "Zavřít", "Close") : cmdOpen.Enabled = True
+                OpenTextCmd(False) : cmdOpen.Enabled = True
                 Inform(If(bLge, "...zvolte Zavřít databázi", "...click CLOSE database"), -1)
             Case Else
         End Select

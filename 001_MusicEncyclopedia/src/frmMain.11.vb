@@ -22,8 +22,8 @@ Partial Public Class frmMain
         Dim response As MsgBoxResult = _
             MsgBox(dText, MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, dTitle)
         If response = MsgBoxResult.Yes Then
-            KillFile(SD.FullName, True)
-            ' The list item is removed only after KillFile returns. This relies on a row being
+            If Not KillFile(SD.FullName, True) Then Exit Sub
+            ' The list item is removed only after the file is gone. This relies on a row being
             ' selected.
             lvwDatabase.SelectedItems(0).Remove()
             Inform(If(bLge, "Databáze ", "Database ") & SD.Title & If(bLge, " smazána z", " was deleted from") & NR & SD.FullName, 2)
@@ -66,6 +66,8 @@ Partial Public Class frmMain
     ''' This runs on the thread that started the worker, so the form can be updated here.
     ''' </summary>
     Private Sub bgwLoadDatabases_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        ' A database that could not be read ended the search; the databases after it are not listed.
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message, MsgBoxStyle.Exclamation, e.Error.Source)
         Inform(lvwDatabase.Items.Count & If(bLge, " databáze nalezeny.", " databases were found."), 2)
         ' Info64 doubles as a list of files and a sentinel. Setting it to "informed" means the
         ' 64-bit warning appears only once while the form is open.
@@ -86,18 +88,18 @@ Partial Public Class frmMain
         ' Any exception while reading as XML, including a malformed file, sends the file on to the
         ' Access attempt.
         Try 'Je nová databáze ?
-            Dim reader As XmlTextReader = New XmlTextReader(dbFullName)
-            reader.XmlResolver = Nothing
-            While reader.Read()
-                Select Case reader.NodeType
-                    Case XmlNodeType.Element
-                        Select Case reader.Name
-                            Case "Main"
-                                Exit While
-                        End Select
-                End Select
-            End While
-            reader.Close()
+            Using reader As XmlTextReader = New XmlTextReader(dbFullName)
+                reader.XmlResolver = Nothing
+                While reader.Read()
+                    Select Case reader.NodeType
+                        Case XmlNodeType.Element
+                            Select Case reader.Name
+                                Case "Main"
+                                    Exit While
+                            End Select
+                    End Select
+                End While
+            End Using
             Status = "ready"
         Catch ex As Exception 'Je stará databáze ?
             Try
@@ -177,51 +179,51 @@ Partial Public Class frmMain
             Dim XFields As Integer
 
             Const xMaxFields As Integer = 7
-            Dim reader As XmlTextReader = New XmlTextReader(Soubor.FullName)
-            reader.XmlResolver = Nothing
+            Using reader As XmlTextReader = New XmlTextReader(Soubor.FullName)
+                reader.XmlResolver = Nothing
 
-            While reader.Read()
-                Select Case reader.NodeType
-                    Case XmlNodeType.Element
-                        Select Case reader.Name
-                            Case "heslo"
-                                reader.Read()
-                                XFields += 1
-                                heslo = reader.Value
-                            Case "umelec"
-                                reader.Read()
-                                XFields += 1
-                                umelec = reader.Value
-                            Case "stavba"
-                                reader.Read()
-                                XFields += 1
-                                stavba = reader.Value
-                            Case "zalozeno"
-                                reader.Read()
-                                XFields += 1
-                                zalozeno = CDate(reader.Value)
-                            Case "zmeneno"
-                                reader.Read()
-                                XFields += 1
-                                zmeneno = CDate(reader.Value)
-                            Case "zakladatel"
-                                reader.Read()
-                                XFields += 1
-                                zakladatel = reader.Value
-                            Case "kontakt"
-                                reader.Read()
-                                XFields += 1
-                                kontakt = reader.Value
-                        End Select
-                End Select
-                ' This counts element occurrences, not distinct names, so a repeated element also
-                ' counts toward the limit. With fewer than 7 fields the whole file is read, and
-                ' any date not found stays Date.MinValue.
-                If XFields = xMaxFields Then
-                    Exit While
-                End If
-            End While
-            reader.Close()
+                While reader.Read()
+                    Select Case reader.NodeType
+                        Case XmlNodeType.Element
+                            Select Case reader.Name
+                                Case "heslo"
+                                    reader.Read()
+                                    XFields += 1
+                                    heslo = reader.Value
+                                Case "umelec"
+                                    reader.Read()
+                                    XFields += 1
+                                    umelec = reader.Value
+                                Case "stavba"
+                                    reader.Read()
+                                    XFields += 1
+                                    stavba = reader.Value
+                                Case "zalozeno"
+                                    reader.Read()
+                                    XFields += 1
+                                    zalozeno = CDate(reader.Value)
+                                Case "zmeneno"
+                                    reader.Read()
+                                    XFields += 1
+                                    zmeneno = CDate(reader.Value)
+                                Case "zakladatel"
+                                    reader.Read()
+                                    XFields += 1
+                                    zakladatel = reader.Value
+                                Case "kontakt"
+                                    reader.Read()
+                                    XFields += 1
+                                    kontakt = reader.Value
+                            End Select
+                    End Select
+                    ' This counts element occurrences, not distinct names, so a repeated element also
+                    ' counts toward the limit. With fewer than 7 fields the whole file is read, and
+                    ' any date not found stays Date.MinValue.
+                    If XFields = xMaxFields Then
+                        Exit While
+                    End If
+                End While
+            End Using
             ' The key is the creation date as day.month.year without zero padding, followed by
             ' dbPassword. For example, 5 March 2012 gives "5.3.2012". Changing this format stops
             ' existing files from decrypting.

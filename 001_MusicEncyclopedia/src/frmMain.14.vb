@@ -203,7 +203,7 @@ Partial Public Class frmMain
         Dim r As dsLoadA.AlbaRow
         If cboYear.Text <> "" Then
             If sFilterA <> "" Then sFilterA &= " AND "
-            sFilterA &= "Released " & cmdYear.Text & " " & cboYear.Text
+            sFilterA &= "Released " & cmdYear.Text & " " & Val(cboYear.Text)
         End If
         dvAlba = New DataView(DsEncyklopedie.Alba)
         dvAlba.RowFilter = sFilterA

@@ -282,7 +282,7 @@ Partial Public Class frmMain
             Else
                 sl.SetColumnError("Num", "")
             End If
-            sl.Text = If(getNumRows(DsLoad.Texty, "Song", sl.Song, "", "") > 1, True, False)
+            sl.Text = If(getNumRows(DsEncyklopedie.Texty, "Song", sl.Song, "", "") > 0, True, False)
         Next
         If zprav Then
             Inform(If(bLge, "Nastala chyba.", "Error happened."), -1)

@@ -159,7 +159,7 @@ Partial Public Class frmMain
         Next
         memRelation = newRelation
         gbxLyric1.Text = CStr(IIf(bLge, "Text a jeho překlady", "Lyric and its translations")) & ":   " & memRelation
-        loadCombo(cboSongL, DsEncyklopedie.Skladby, "Song")
+        loadCombo(cboSongL, DsEncyklopedie.Texty, "Song")
         Inform(CStr(IIf(bLge, "Propojení textu změměno.", "Lyrics have new relation.")), -1)
         ' Marks the data as changed.
         OD.Adjusted = True
@@ -282,7 +282,8 @@ Partial Public Class frmMain
         With cboLingua2
             If MessageBox.Show(CStr(IIf(bLge, "Opravdu chcete odstranit ", "Are you sure you want to delete ")) & .Text & CStr(IIf(bLge, " překlad?", " translation?")), memRelation, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
             ' The row is deleted before the combo boxes change, while .Text still names its
-            ' language.
+            ' language; the name is kept for the message.
+            Dim Language As String = .Text
             getRowLingua(.Text).Delete()
             ' Removing the shown language must not load it again (Mono reports the removal as a
             ' change of selection).
@@ -305,7 +306,7 @@ Partial Public Class frmMain
             End If
             loadCombo(cboLinguaL, DsEncyklopedie.Texty, "Lingua")
             loadCombo(cboSongL, DsEncyklopedie.Texty, "Song")
-            Inform(.Text & CStr(IIf(bLge, " překlad odstraněn.", " translation removed.")), -1)
+            Inform(Language & CStr(IIf(bLge, " překlad odstraněn.", " translation removed.")), -1)
         End With
     End Sub
 

@@ -325,7 +325,7 @@ Partial Public Class frmMain
                             .DrawString(If(bLge, "Narozen(a)", "Birth"), fSmall, Brushes.Black, 50 + gX, 175 + a)
                             .DrawString(dr.Birth.ToShortDateString, fLower, Brushes.Black, 50 + gX, 185 + a)
                             .DrawString(If(bLge, "Věk", "Age"), fSmall, Brushes.Black, 150 + gX, 175 + a)
-                            .DrawString(Today.Year - dr.Birth.Year, fLower, Brushes.Black, 150 + gX, 185 + a)
+                            .DrawString(Today.Year - dr.Birth.Year - If(dr.Birth.AddYears(Today.Year - dr.Birth.Year) > Today, 1, 0), fLower, Brushes.Black, 150 + gX, 185 + a)
                             .DrawString(If(bLge, "Stav", "Status"), fSmall, Brushes.Black, 200 + gX, 175 + a)
                             .DrawString(dr.Status, fLower, Brushes.Black, 200 + gX, 185 + a)
                             .DrawString(lblFrom.Text, fSmall, Brushes.Black, 300 + gX, 175 + a)

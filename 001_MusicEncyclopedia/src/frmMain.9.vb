@@ -335,7 +335,14 @@ Partial Public Class frmMain
             Inform(IIf(bLge, "probíhá kopírování...", "copying file..."), -1)
             ' Lets the status text repaint before the blocking copy starts.
             Application.DoEvents()
-            NewFile.CopyTo(OldFile.FullName)
+            Try
+                NewFile.CopyTo(OldFile.FullName)
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                TabControl.Enabled = True
+                MsgBox(ex.Message, MsgBoxStyle.Critical, Title)
+                Exit Sub
+            End Try
             ' From here on, the copy in CestaData is the file that gets listed, not the one the
             ' user picked.
             NewFile = New IO.FileInfo(OldFile.FullName)
@@ -346,9 +353,10 @@ Partial Public Class frmMain
 
         showDatabase(New IO.FileInfo(NewFile.FullName))
         Inform(NewFile.FullName & IIf(bLge, " byl přidán do seznamu.", " was added to list."), 2)
-        ' Selects the last list item, on the assumption that the entry just added was appended at
-        ' the end.
-        lvwDatabase.Items(lvwDatabase.Items.Count - 1).Selected = True
+        ' Selects the entry just added, wherever a sorted list put it.
+        For Each Item As ListViewItem In lvwDatabase.Items
+            If Item.Tag.ToString = NewFile.FullName Then Item.Selected = True
+        Next
     End Sub
 
     ''' <summary>

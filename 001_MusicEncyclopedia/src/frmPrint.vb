@@ -170,7 +170,7 @@ Public Class frmPrint
                     ' iSettedRows counts the lines this album will take, so the whole album can be
                     ' moved to the next page instead of being split. Each group of fields shares
                     ' one line, and wrapped text adds one line per piece.
-                    If chkSerNum.Checked Or chkCheck.Checked Then iSettedRows = iSettedRows + 1
+                    If chkSerNum.Checked Or chkCheck.Checked Or chkGenre.Checked Then iSettedRows = iSettedRows + 1
 
                     If chkKind.Checked Or chkAlbum.Checked Or chkYear.Checked Then iSettedRows = iSettedRows + 1
 
@@ -178,7 +178,7 @@ Public Class frmPrint
 
                     If chkCover.Checked Or chkRecord.Checked Then iSettedRows = iSettedRows + 1
 
-                    If chkDetail.Checked Then iSettedRows = iSettedRows + ShortLines(row.Details, imgx).Count
+                    If chkDetail.Checked Then iSettedRows = iSettedRows + ShortLines(row.Details, 95).Count
                     Dim cmp As Integer = 0
                     If chkSongs.Checked Or chkDetails.Checked Or chkMinutes.Checked Then
                         dvSkladby.RowFilter = "SerNum = '" & fixApo(cserNum) & "'"
@@ -212,8 +212,9 @@ Public Class frmPrint
                     ' near 150 + 960 = 1110, level with the page number at 1100. For example, y =
                     ' 800 gives 40 used lines, and an album needing 9 more (49 > 48) moves to the
                     ' next page. The blank gap added after each album is not counted in
-                    ' iSettedRows.
-                    If (y / 20 + iSettedRows) > 48 Then
+                    ' iSettedRows. An album that needs more than a whole page starts a page of its own
+                    ' and runs past its foot.
+                    If y > 0 And (y / 20 + iSettedRows) > 48 Then
                         ' The next PrintPage call skips every disc number until it reaches this
                         ' one, then prints from there on.
                         Line = sernum
@@ -229,7 +230,7 @@ Public Class frmPrint
                         Dim ms As New System.IO.MemoryStream(imgData)
                         .DrawImage(System.Drawing.Image.FromStream(ms), New Rectangle(650, 150 + y, 100, 100))
                     End If
-                    If chkSerNum.Checked = True Or chkCheck.Checked = True Then
+                    If chkSerNum.Checked = True Or chkCheck.Checked = True Or chkGenre.Checked = True Then
                         Dim s As String = ""
                         If chkSerNum.Checked Then s = s & If(modMain.bLge, "Číslo disku: ", "Disk number: ") & cserNum & " "
                         If chkCheck.Checked Then s = s & If(modMain.bLge, "Ověřeno: ", "Authentication: ") & LCase(row.Tried.ToString) & " "

@@ -99,8 +99,8 @@ Module modMain
         Return True
     End Function
     ''' <summary>
-    ''' Returns False only for an empty path. Otherwise Finally sets True whether or not the delete
-    ''' succeeded, and a failure shows only as a message box when Info is True.
+    ''' Returns False for an empty path and when the file is still there after the delete; a
+    ''' failure shows as a message box when Info is True.
     ''' </summary>
     Public Function KillFile(ByVal FullNamePath As String, Optional ByVal Info As Boolean = True) As Boolean
         If FullNamePath = "" Then Exit Function
@@ -113,7 +113,7 @@ Module modMain
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
             End If
         Finally
-            KillFile = True
+            KillFile = Not IO.File.Exists(FullNamePath)
         End Try
     End Function
     ''' <summary>

@@ -57,6 +57,7 @@ Module clsNGSRegistry
             ' opened read-only and closed again.
             rk = rk.OpenSubKey(strKey, False)
         Catch
+            rk = Nothing
         End Try
 
         If rk Is Nothing Then
@@ -158,8 +159,11 @@ Module clsNGSRegistry
         rk = GetRegKey(lngrootkey)
 
         ' DeleteSubKey throws when the key still has subkeys, so a key with children is removed
-        ' with DeleteSubKeyTree.
-        If rk.OpenSubKey(strKey).SubKeyCount > 0 Then
+        ' with DeleteSubKeyTree. The key opened to count them is closed before it is deleted.
+        Dim sky As RegistryKey = rk.OpenSubKey(strKey)
+        Dim iSubKeys As Integer = sky.SubKeyCount
+        sky.Close()
+        If iSubKeys > 0 Then
             rk.DeleteSubKeyTree(strKey)
         Else
             rk.DeleteSubKey(strKey)
@@ -259,6 +263,7 @@ Module clsNGSRegistry
             Else
                 sValNameList = sky.GetValueNames()
                 QueryRegNames = sValNameList
+                sky.Close()
             End If
         Catch
             QueryRegNames = sValNameList
@@ -288,6 +293,7 @@ Module clsNGSRegistry
             Else
                 sKeyList = sky.GetSubKeyNames()
                 QueryRegKeys = sKeyList
+                sky.Close()
             End If
         Catch
             QueryRegKeys = sKeyList
@@ -317,7 +323,7 @@ Module clsNGSRegistry
             For Each sKey In sky.GetValueNames
                 Val = ""
 
-                If LCase(CStr(sky.GetValue(sKey, Val))).Contains(LCase(strVal)) Then
+                If LCase(sky.GetValue(sKey, Val).ToString).Contains(LCase(strVal)) Then
                     FindRegValue = sKey
                     Exit For
                 End If
