@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 Imports System.Security.Cryptography
+Imports System.Security.Permissions
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMain
