@@ -4,8 +4,6 @@ Imports System.Runtime.InteropServices
 Imports System.Drawing.Color
 Imports System.Drawing.Printing
 Imports Music_Encyclopedia.modMain
-Imports Music_Encyclopedia.modLoad
-Imports Music_Encyclopedia.modDB
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
@@ -166,24 +164,24 @@ moc:
     ''' </summary>
     Private Sub StateBackNext(ByVal What As String)
         Dim Back As Boolean
-        Dim Nexto As Boolean
+        Dim NextEnabled As Boolean
         Select Case What
             Case "off"
                 Back = False
-                Nexto = False
+                NextEnabled = False
             Case "back"
                 Back = True
-                Nexto = cmdNextA.Enabled
+                NextEnabled = cmdNextA.Enabled
             Case "next"
-                Nexto = True
+                NextEnabled = True
                 Back = cmdBackA.Enabled
         End Select
         cmdBackA.Enabled = Back
-        cmdNextA.Enabled = Nexto
+        cmdNextA.Enabled = NextEnabled
         cmdBackS.Enabled = Back
-        cmdNextS.Enabled = Nexto
+        cmdNextS.Enabled = NextEnabled
         cmdBackO.Enabled = Back
-        cmdNextO.Enabled = Nexto
+        cmdNextO.Enabled = NextEnabled
 
     End Sub
     Private Sub ResizeAlbum()
@@ -320,8 +318,8 @@ moc:
     End Sub
 
     Private Sub PrintDocument_PrintPageFindLyric(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-        Dim fontTItle24 As New Font("Tahoma", 24, FontStyle.Bold)
-        Dim fontTItle11 As New Font("Tahoma", 11, FontStyle.Bold Or FontStyle.Underline)
+        Dim fontTitle24 As New Font("Tahoma", 24, FontStyle.Bold)
+        Dim fontTitle11 As New Font("Tahoma", 11, FontStyle.Bold Or FontStyle.Underline)
         Dim font7 As New Font("Tahoma", 7, FontStyle.Bold)
         Dim font10Bold As New Font("Tahoma", 10, FontStyle.Bold)
         Dim font10Reg As New Font("Tahoma", 10, FontStyle.Regular)
@@ -351,8 +349,8 @@ moc:
 
         With e.Graphics
             .DrawImage(My.Resources.Main, New Rectangle(55, 55, 70, 70))
-            .DrawString(OD.Title, fontTItle24, Brushes.Black, 120, 60)
-            .DrawString("Music Encyklopedia", fontTItle11, Brushes.Black, 125, 100)
+            .DrawString(OD.Title, fontTitle24, Brushes.Black, 120, 60)
+            .DrawString("Music Encyklopedia", fontTitle11, Brushes.Black, 125, 100)
             .DrawString(If(bLge, "Verze.", "Version.") & OD.Build, font7, Brushes.Black, 650, 100)
             .DrawString(Today.ToShortDateString, font7, Brushes.Black, 650, 110)
             .DrawString(If(bLge, "Skladba", "Song"), font10Bold, Brushes.Black, 50, 150)
@@ -458,7 +456,7 @@ moc:
     End Sub
     Private Sub cmdAddLyric_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddLyric.Click
 
-        Dim Finis As Boolean
+        Dim Finished As Boolean
         Dim Temp As String
         Dim message As String = ""
         Temp = ""
@@ -468,8 +466,8 @@ moc:
             Temp = InputBox(message & NR & NR & If(bLge, "Vložte nový jazyk překladu:", "Enter new language of translation:"), If(bLge, "Nový překlad", "New translation"), Temp)
             If Temp = "" Then Exit Sub
             ' A language that already exists is rejected and asked for again.
-            If IsNothing(getRowLingua(Temp)) Then Finis = True Else message = If(bLge, "Jazyk ", "Language ") & UCase(Temp) & If(bLge, " již existuje.", " already exists.")
-        Loop Until Finis
+            If IsNothing(getRowLingua(Temp)) Then Finished = True Else message = If(bLge, "Jazyk ", "Language ") & UCase(Temp) & If(bLge, " již existuje.", " already exists.")
+        Loop Until Finished
 
         ' The new translation takes the current text of txtLyric2 before that box is cleared.
         DsEncyklopedie.Texty.AddTextyRow(Temp, txtLyric2.Text, memRelation, "")

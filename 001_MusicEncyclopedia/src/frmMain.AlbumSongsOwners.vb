@@ -16,7 +16,7 @@ Partial Public Class frmMain
         Dim h13 As New Font("Tahoma", 11, FontStyle.Bold Or FontStyle.Underline)
         Dim h11 As New Font("Tahoma", 11, FontStyle.Bold)
         Dim h7 As New Font("Tahoma", 7, FontStyle.Bold)
-        Dim const9 As New Font("Tahoma", 10, FontStyle.Regular)
+        Dim font10 As New Font("Tahoma", 10, FontStyle.Regular)
 
         Dim g As Graphics = e.Graphics
         g.DrawImage(My.Resources.Main, New Rectangle(50 + xx, 55, 70, 70))
@@ -32,25 +32,25 @@ Partial Public Class frmMain
         If cboGenreA.Text <> "" Then s &= If(bLge, ", žánr je ", ", genre is ") & cboGenreA.Text
         ' The disc number is printed only when no genre is given.
         If cboGenreA.Text = "" Then s &= If(bLge, ", číslo disku je ", ", disc number is ") & txtSerNum.Text
-        g.DrawString(s, const9, Brushes.Black, 50 + xx, 170)
+        g.DrawString(s, font10, Brushes.Black, 50 + xx, 170)
 
         g.DrawString(lblLabel.Text, h7, Brushes.Black, 50 + xx, 200)
-        g.DrawString(txtLabel.Text, const9, Brushes.Black, 50 + xx, 210)
+        g.DrawString(txtLabel.Text, font10, Brushes.Black, 50 + xx, 210)
         g.DrawString(lblProducent.Text, h7, Brushes.Black, 250 + xx, 200)
-        g.DrawString(txtProducent.Text, const9, Brushes.Black, 250 + xx, 210)
+        g.DrawString(txtProducent.Text, font10, Brushes.Black, 250 + xx, 210)
         g.DrawString(lblCover.Text, h7, Brushes.Black, 50 + xx, 230)
-        g.DrawString(txtCover.Text, const9, Brushes.Black, 50 + xx, 240)
+        g.DrawString(txtCover.Text, font10, Brushes.Black, 50 + xx, 240)
         g.DrawString(If(bLge, "Nahrál a namixoval", "Record & Mix"), h7, Brushes.Black, 250 + xx, 230)
-        g.DrawString(txtRecord.Text, const9, Brushes.Black, 250 + xx, 240)
+        g.DrawString(txtRecord.Text, font10, Brushes.Black, 250 + xx, 240)
 
         g.DrawString(lblDetails.Text, h7, Brushes.Black, 50 + xx, 275)
 
-        Dim prom As New ArrayList(ShortLines(txtDetails.Text, 95))
+        Dim DetailLines As New ArrayList(ShortLines(txtDetails.Text, 95))
         Dim s95 As String
         Dim i As Integer = 0
         ' Each entry is drawn 20 units below the one before, at 285, 305, 325 and so on.
-        For Each s95 In prom
-            g.DrawString(s95, const9, Brushes.Black, 50 + xx, 285 + i)
+        For Each s95 In DetailLines
+            g.DrawString(s95, font10, Brushes.Black, 50 + xx, 285 + i)
             i += 20
         Next
 
@@ -73,10 +73,10 @@ Partial Public Class frmMain
         a = 0
         Dim sl As dsLoadA.SkladbyRow
         For Each sl In DsLoad.Skladby
-            g.DrawString(sl.Num.ToString & ".", const9, Brushes.Black, 50 + xx, 355 + a)
-            g.DrawString(sl.Song, const9, Brushes.Black, 100 + xx, 355 + a)
-            g.DrawString(sl.Details, const9, Brushes.Black, 350 + xx, 355 + a)
-            g.DrawString(sl.Minutes, const9, Brushes.Black, 625 + xx, 355 + a)
+            g.DrawString(sl.Num.ToString & ".", font10, Brushes.Black, 50 + xx, 355 + a)
+            g.DrawString(sl.Song, font10, Brushes.Black, 100 + xx, 355 + a)
+            g.DrawString(sl.Details, font10, Brushes.Black, 350 + xx, 355 + a)
+            g.DrawString(sl.Minutes, font10, Brushes.Black, 625 + xx, 355 + a)
             a += 20
         Next
 
@@ -320,11 +320,11 @@ Partial Public Class frmMain
     Private Sub dgSongs_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles dgSongs.DoubleClick
         If LeftClick Then
             Dim row As DataRow = getCurrentRow(DsLoad.Skladby)
-            Dim sou As String = IIf(IsDBNull(row.Item("Song")) = True, "", row.Item("Song"))
-            If sou <> "" Then
+            Dim Song As String = IIf(IsDBNull(row.Item("Song")) = True, "", row.Item("Song"))
+            If Song <> "" Then
                 ' Tab index 5 is selected before loadLyric runs.
                 TabControl.SelectedIndex = 5
-                Call loadLyric(sou)
+                Call loadLyric(Song)
             End If
         End If
     End Sub
@@ -372,13 +372,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdPlayS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdPlayS.Click
-        Dim sou As String = getCurrentRow(DsLoad.Skladby)("Music").ToString
+        Dim MusicFile As String = getCurrentRow(DsLoad.Skladby)("Music").ToString
         If txtPlayer.Text = "" Then
             ' The path is wrapped in quotes so that spaces in it survive. Any player text is used
             ' as the start of the command.
-            LaunchProcess("""" & sou & """")
+            LaunchProcess("""" & MusicFile & """")
         Else
-            LaunchProcess(txtPlayer.Text & " """ & sou & """")
+            LaunchProcess(txtPlayer.Text & " """ & MusicFile & """")
         End If
     End Sub
 

@@ -4,7 +4,7 @@ Imports System.Text
 Imports System.IO
 Imports System.ComponentModel
 Imports Microsoft.Win32
-Imports Encyclopedia.SharedMemory
+Imports Music_Encyclopedia.SharedMemory
 Imports System.Security.Cryptography
 Imports System.Runtime.InteropServices
 Imports System.Reflection

@@ -285,14 +285,14 @@ Partial Public Class frmMain
             ArrSerNum.Add(r.SerNum)
         Next
         Dim frmPrint As New frmPrint
-        frmPrint.StringFindKey = Trim(dgAlbum.CaptionText)
-        frmPrint.ArrayListarrSerNum = ArrSerNum
+        frmPrint.FindKeyText = Trim(dgAlbum.CaptionText)
+        frmPrint.SerNumList = ArrSerNum
         frmPrint.ShowDialog(Me)
         frmPrint.Dispose()
     End Sub
     Private Sub PrintDocument_PrintPageFindAlbum(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim Font24B As New Font("Tahoma", 24, FontStyle.Bold)
-        Dim Font95UB As New Font("Tahoma", 11, FontStyle.Underline Or FontStyle.Bold)
+        Dim Font11UB As New Font("Tahoma", 11, FontStyle.Underline Or FontStyle.Bold)
         Dim Font7B As New Font("Tahoma", 7, FontStyle.Bold)
         Dim Font10B As New Font("Tahoma", 10, FontStyle.Bold)
         Dim Font10 As New Font("Tahoma", 10, FontStyle.Regular)
@@ -303,7 +303,6 @@ Partial Public Class frmMain
 
         Pages += 1
         'Now I am here with the each page (Both pantings)
-        Dim bStart As Boolean
         If PrintDocument.PrinterSettings.PrintRange = Printing.PrintRange.SomePages And pLine = "(SP)" Then 'find position
             For Each r As dsLoadA.AlbaRow In DsLoad.Alba
                 a += 25
@@ -323,7 +322,7 @@ Partial Public Class frmMain
             .DrawImage(My.Resources.Main, New Rectangle(55, 55, 70, 70))
             .DrawString(OD.Title, Font24B, _
                 Brushes.Black, 120, 60)
-            .DrawString("Music Encyklopedia", Font95UB, Brushes.Black, _
+            .DrawString("Music Encyklopedia", Font11UB, Brushes.Black, _
                 125, 100)
             .DrawString(If(bLge, "Verze.", "Version.") & OD.Build, Font7B, Brushes.Black, 710, 100)
             .DrawString(Today.ToShortDateString, Font7B, Brushes.Black, 710, 110)

@@ -199,7 +199,7 @@ Partial Public Class frmMain
 
     Private Sub PrintDocument_PrintPageLyric(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim fontTitle As New Font("Tahoma", 24, FontStyle.Bold)
-        Dim fontIntrpr As New Font("Tahoma", 11, CType(FontStyle.Bold Or FontStyle.Underline, FontStyle))
+        Dim fontIntrpr As New Font("Tahoma", 11, FontStyle.Bold Or FontStyle.Underline)
         Dim fontLingua As New Font("Tahoma", 10, FontStyle.Bold)
         Dim fontMetric As New Font("Tahoma", 7, FontStyle.Bold)
         Dim fontText As New Font("Tahoma", 9, FontStyle.Regular)

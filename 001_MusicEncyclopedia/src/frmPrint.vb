@@ -13,7 +13,7 @@ Public Class frmPrint
     ''' <summary>
     ''' Disc numbers to print, in list order.
     ''' </summary>
-    Public Property ArrayListarrSerNum() As ArrayList
+    Public Property SerNumList() As ArrayList
         Get
             Return arrSerNum
         End Get
@@ -22,7 +22,7 @@ Public Class frmPrint
         End Set
     End Property
     Private FindKey As String
-    Public Property StringFindKey() As String
+    Public Property FindKeyText() As String
         Get
             Return FindKey
         End Get
@@ -130,12 +130,11 @@ Public Class frmPrint
     End Sub
     Private Sub PrintDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
         Dim fontTitle As Font = New Font("Tahoma", 24, FontStyle.Bold)
-        Dim font1 As Font = New Font("Tahoma", 11, FontStyle.Bold)
+        Dim font11b As Font = New Font("Tahoma", 11, FontStyle.Bold)
         Dim font7 As Font = New Font("Tahoma", 7, FontStyle.Bold)
-        Dim font12_u As Font = New Font("Tahoma", 10, FontStyle.Bold Or FontStyle.Underline)
         Dim font10 As Font = New Font("Tahoma", 10, FontStyle.Regular)
         Dim font9 As Font = New Font("Tahoma", 9, FontStyle.Regular)
-        Dim font12b As Font = New Font("Tahoma", 10, FontStyle.Bold)
+        Dim font10b As Font = New Font("Tahoma", 10, FontStyle.Bold)
         Dim exi As Boolean
         Dim iyp As Integer = 20
         ' All drawing on a page is placed at 150 + y, so y starts at zero on every page.
@@ -144,7 +143,7 @@ Public Class frmPrint
         With e.Graphics
             .DrawImage(My.Resources.Main, New Rectangle(55, 55, 70, 70))
             .DrawString(modMain.OD.Title, fontTitle, Brushes.Black, 120, 60)
-            .DrawString("Music Encyklopedia", font1, Brushes.Black, 125, 100)
+            .DrawString("Music Encyklopedia", font11b, Brushes.Black, 125, 100)
             .DrawString(If(modMain.bLge, "Verze.", "Version.") & modMain.OD.Build, font7, Brushes.Black, 695, 90)
             .DrawString(Today.ToShortDateString, font7, Brushes.Black, 695, 100)
             .DrawLine(New Pen(Brushes.Black, 1), 125, 120, 748, 120)
@@ -207,18 +206,18 @@ Public Class frmPrint
                         arr = ShortLines(st, imgx)
                         iSettedRows = iSettedRows + arr.Count
                     End If
-                    ' Each printed line advances y by iyp (20), so y / 20 is the number of lines
+                    ' Each printed line advances y by iyp (20), so y / iyp is the number of lines
                     ' already used on this page. With 48 lines at most, the deepest line starts
                     ' near 150 + 960 = 1110, level with the page number at 1100. For example, y =
                     ' 800 gives 40 used lines, and an album needing 9 more (49 > 48) moves to the
                     ' next page. The blank gap added after each album is not counted in
                     ' iSettedRows. An album that needs more than a whole page starts a page of its own
                     ' and runs past its foot.
-                    If y > 0 And (y / 20 + iSettedRows) > 48 Then
+                    If y > 0 And (y / iyp + iSettedRows) > 48 Then
                         ' The next PrintPage call skips every disc number until it reaches this
                         ' one, then prints from there on.
                         Line = sernum
-                        .DrawString(CType(Pages, String), font12b, Brushes.Black, 750, 1100)
+                        .DrawString(CType(Pages, String), font10b, Brushes.Black, 750, 1100)
 
                         e.HasMorePages = True
                         ' Leaving here skips FindKey and the trailing page number, so the number
@@ -244,7 +243,7 @@ Public Class frmPrint
                         If chkKind.Checked Then s = s & row.Kind & " "
                         If chkAlbum.Checked Then s = s & "album " & row.Album & " "
                         If chkYear.Checked Then s = s & If(modMain.bLge, "vydáno ", "released ") & row("Released").ToString & " "
-                        .DrawString(s, font12b, Brushes.Black, 50, 150 + y)
+                        .DrawString(s, font10b, Brushes.Black, 50, 150 + y)
                         y = y + iyp
                     End If
                     If chkLabel.Checked = True Or chkProducent.Checked = True Then
@@ -263,7 +262,6 @@ Public Class frmPrint
                     End If
                     If chkDetail.Checked Then
                         .DrawString("info:", font9, Brushes.Black, 50, 150 + y)
-                        Dim info As String = "info: " & row.Details
                         Dim arr2 As New ArrayList(ShortLines(row.Details, 95))
                         Dim s As String
                         For Each s In arr2
@@ -291,10 +289,10 @@ Public Class frmPrint
                 End If
             Next
             ' FindKey is reached only after the last album, so it appears on the final page only.
-            .DrawString(FindKey, font12b, Brushes.Black, 50, 150 + y)
+            .DrawString(FindKey, font10b, Brushes.Black, 50, 150 + y)
             ' A single-page job gets no page number. Earlier pages drew theirs before leaving.
             If Pages > 1 Then
-                .DrawString(CType(Pages, String), font12b, Brushes.Black, 750, 1100)
+                .DrawString(CType(Pages, String), font10b, Brushes.Black, 750, 1100)
             End If
         End With
     End Sub

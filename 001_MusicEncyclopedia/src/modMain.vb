@@ -92,7 +92,7 @@ Module modMain
             If TestFold.Attributes = (IO.FileAttributes.Directory Or IO.FileAttributes.Hidden Or IO.FileAttributes.System) Then Return False
             ' The listing is the access test: a folder that cannot be enumerated throws and is
             ' reported as False.
-            Dim Registry As IO.FileInfo() = TestFold.GetFiles("*.txt", IO.SearchOption.TopDirectoryOnly)
+            Dim Files As IO.FileInfo() = TestFold.GetFiles("*.txt", IO.SearchOption.TopDirectoryOnly)
         Catch
             Return False
         End Try
@@ -149,8 +149,8 @@ Module modMain
     Public Function GetName(ByRef FullNamePath As String) As String
         If FullNamePath = "" Then Return ""
         FullNamePath = StringRemoveQuotationMarks(FullNamePath)
-        Dim slasher As String() = FullNamePath.Split("\/".ToCharArray())
-        GetName = slasher(UBound(slasher))
+        Dim Parts As String() = FullNamePath.Split("\/".ToCharArray())
+        GetName = Parts(UBound(Parts))
     End Function
     ''' <summary>
     ''' Returns the folder without a trailing separator, so C:\Music\a.txt gives C:\Music. The path
@@ -307,8 +307,7 @@ Module modMain
     End Function
     Public Function StringToBytes(ByVal Text As String) As Byte()
         ' ASCII encoding replaces characters above 127 with "?".
-        Dim encl As New System.Text.ASCIIEncoding
-        StringToBytes = encl.GetBytes(Text)
+        StringToBytes = New System.Text.ASCIIEncoding().GetBytes(Text)
     End Function
     ''' <summary>
     ''' Chr maps bytes above 127 through the system ANSI code page, so only ASCII bytes round-trip
