@@ -227,8 +227,7 @@ Module clsNGSRegistry
                 QueryRegValue = ""
                 Exit Function
             Else
-                Dim s As String = sky.GetValue(strValName, objDefault)
-                QueryRegValue = s
+                QueryRegValue = sky.GetValue(strValName, objDefault)
                 sky.Close()
                 sky = Nothing
             End If
@@ -310,7 +309,6 @@ Module clsNGSRegistry
         Dim rk As RegistryKey
         Dim sky As RegistryKey
         Dim sKey As String
-        Dim Val As String
 
         rk = GetRegKey(lngrootkey)
         FindRegValue = ""
@@ -321,9 +319,7 @@ Module clsNGSRegistry
             End If
 
             For Each sKey In sky.GetValueNames
-                Val = ""
-
-                If LCase(sky.GetValue(sKey, Val).ToString).Contains(LCase(strVal)) Then
+                If LCase(sky.GetValue(sKey, "").ToString).Contains(LCase(strVal)) Then
                     FindRegValue = sKey
                     Exit For
                 End If
