@@ -53,6 +53,12 @@ Public Class DatabaseTests
                        Assert.True(f.txtArtist.ReadOnly)
                        f.txtPass.Text = "secret"
                        Assert.False(f.txtArtist.ReadOnly)
+                       ' Changed and closed at once again, it is raised again.
+                       f.txtFounder.Text = "Another founder"
+                       f.cmdSave.PerformClick()
+                       f.TabControl.SelectedTab = f.tbpDatabase
+                       f.cmdOpen.PerformClick()
+                       Assert.Equal(3, ReadDatabase(File).Main(0).stavba)
                    End Sub)
     End Sub
 

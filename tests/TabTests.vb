@@ -117,7 +117,15 @@ Public Class TabTests
     Sub AlbumsAreBrowsedAddedSavedAndRemovedWithTheirChecks()
         OnUIThread(Sub()
                        NewHome()
-                       Dim f = Opened()
+                       ' The album New starts from was saved with its boxes empty.
+                       Dim File = NewDatabaseOfTwoAlbums("Band")
+                       Using ds = ReadDatabase(File)
+                           For Each Box In {"Label", "Producent", "RecordMix", "Cover", "Genre"}
+                               ds.Alba.FindBySerNum("CD-1")(Box) = DBNull.Value
+                           Next
+                           ds.WriteXml(File)
+                       End Using
+                       Dim f = StartAndOpen("Band")
                        f.TabControl.SelectedTab = f.tbpAlbum
                        f.cmdNextA.PerformClick()
                        Assert.Equal("CD-2", f.txtSerNum.Text)

@@ -411,12 +411,12 @@ Partial Public Class frmMain
                 r("Released") = drcurr("Released")
                 r.Tried = False
                 r.Kind = drcurr("Kind")
-                r.Label = drcurr("Label")
-                r.Producent = drcurr("Producent")
-                r.RecordMix = drcurr("RecordMix")
-                r.Cover = drcurr("Cover")
+                r("Label") = drcurr("Label")
+                r("Producent") = drcurr("Producent")
+                r("RecordMix") = drcurr("RecordMix")
+                r("Cover") = drcurr("Cover")
                 r.Details = ""
-                r.Genre = drcurr("Genre")
+                r("Genre") = drcurr("Genre")
                 DsEncyklopedie.Alba.AddAlbaRow(r)
                 Inform(If(bLge, "Nové album přidáno.", "New album was added."), -1)
             End If

@@ -309,7 +309,7 @@ Partial Public Class frmMain
         DsEncyklopedie.WriteXml(OD.FullName)                                                                'save database
         DsEncyklopedie.Clear()
         OD.State = "close"                                                                                  'modify right state
-        StateIndexChanged()                                                                                 'change state and command button
+        lsvDatabase_SelectedIndexChanged(lvwDatabase, EventArgs.Empty)                                      'read SD again from the list, change state and command button
         OpenTextCmd(True)                                                                                   'modify commandText
         lblInfo2.Text = ""                                                                                  'clear status text
         TabControl.Enabled = True                                                                           'enable TabControl
